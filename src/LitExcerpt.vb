@@ -30,7 +30,7 @@ Public Class LitExcerpt
     End Sub
 
     Sub New(Ques As Question)
-        Init(Ques.QuestionText, Ques.Answer1, Ques.Answer2, Ques.Answer3, Ques.Answer4, Ques.Answer5)
+        Init(Ques.Question, Ques.Answer1, Ques.Answer2, Ques.Answer3, Ques.Answer4, Ques.Answer5)
     End Sub
 
     Sub New(Ques As String, Ans1 As String, Ans2 As String, Ans3 As String, Ans4 As String, Ans5 As String)

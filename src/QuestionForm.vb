@@ -274,7 +274,7 @@ Public Class QuestionForm
                     LitExcerpt = mQuesItem.LitExcerpt
                     ' The converted text is written back onto the question item, and Build also
                     ' runs on every resize, so LineRefs receives its own output on later builds.
-                    mQuesItem.a = LitExcerpt.LineRefs(mQuesItem.a)
+                    mQuesItem.Question = LitExcerpt.LineRefs(mQuesItem.Question)
                     mQuesItem.Answer1 = LitExcerpt.LineRefs(mQuesItem.Answer1)
                     mQuesItem.Answer2 = LitExcerpt.LineRefs(mQuesItem.Answer2)
                     mQuesItem.Answer3 = LitExcerpt.LineRefs(mQuesItem.Answer3)
@@ -358,7 +358,7 @@ Public Class QuestionForm
                     .Height = 0.32 * AvailHeight
                     .Width = 0.4 * AvailWidth
                     .WelvevioColor = mWindowColor
-                    .NewText(mQuesItem.a)
+                    .NewText(mQuesItem.Question)
                     .Visible = True
                 End With
 
@@ -461,7 +461,7 @@ Public Class QuestionForm
                     .Height = 0.4 * AvailHeight
                     .Width = 0.54 * AvailWidth
                     .WelvevioColor = mWindowColor
-                    .NewText(mQuesItem.a)
+                    .NewText(mQuesItem.Question)
                     .Visible = True
                 End With
 
@@ -503,7 +503,7 @@ Public Class QuestionForm
                     .Height = 0.4 * AvailHeight
                     .Width = 0.54 * AvailWidth
                     .WelvevioColor = mWindowColor
-                    .NewText(mQuesItem.a)
+                    .NewText(mQuesItem.Question)
                     .Visible = True
                 End With
 
@@ -565,7 +565,7 @@ Public Class QuestionForm
                     .Height = 0.4 * AvailHeight
                     .Width = 0.54 * AvailWidth
                     .WelvevioColor = mWindowColor
-                    .NewText(mQuesItem.a)
+                    .NewText(mQuesItem.Question)
                     .Visible = True
                 End With
 
@@ -603,7 +603,7 @@ Public Class QuestionForm
                 Choices.Add(mQuesItem.Answer5)
 
 
-                Dim sPlainQuestion As String = mQuesItem.a
+                Dim sPlainQuestion As String = mQuesItem.Question
                 Dim sExpectedAnswer As String = mQuesItem.Answer1
                 Dim i As Integer
                 For i = 1 To 4
@@ -773,7 +773,7 @@ Public Class QuestionForm
                 ' the backslash, so "x=2\4" yields the variable "x=2" and the answer "4". Every
                 ' choice must contain a backslash.
                 Dim Variable As String = Choices.Item(ChosenAnswer).substring(0, InStr(Choices.Item(ChosenAnswer), "\") - 1)
-                Dim sQuestion As String = Replace(mQuesItem.a, "<var>", Variable)
+                Dim sQuestion As String = Replace(mQuesItem.Question, "<var>", Variable)
                 Dim sCorrect As String = Choices.Item(ChosenAnswer).substring(InStr(Choices.Item(ChosenAnswer), "\"))
 
 
@@ -858,7 +858,7 @@ Public Class QuestionForm
                 Next
                 Dim ChosenAnswer As Integer = r.Next(1, Choices.Count + 1)
                 Dim Variable As String = Choices.Item(ChosenAnswer).substring(0, InStr(Choices.Item(ChosenAnswer), "\") - 1)
-                Dim sQuestion As String = Replace(mQuesItem.a, "<var>", Variable)
+                Dim sQuestion As String = Replace(mQuesItem.Question, "<var>", Variable)
                 Dim sCorrect As String = Choices.Item(ChosenAnswer).substring(InStr(Choices.Item(ChosenAnswer), "\"))
 
                 Dim bxWelvevio As WelvevioBox = Me.Controls("welvevioQuestion")
@@ -923,7 +923,7 @@ Public Class QuestionForm
                 Next
                 Dim ChosenAnswer As Integer = r.Next(1, Choices.Count + 1)
                 Dim Variable As String = Choices.Item(ChosenAnswer).substring(0, InStr(Choices.Item(ChosenAnswer), "\") - 1)
-                Dim sQuestion As String = Replace(mQuesItem.a, "<var>", Variable)
+                Dim sQuestion As String = Replace(mQuesItem.Question, "<var>", Variable)
                 Dim sCorrect As String = Choices.Item(ChosenAnswer).substring(InStr(Choices.Item(ChosenAnswer), "\"))
 
                 Dim bxWelvevio As WelvevioBox = Me.Controls("welvevioQuestion")

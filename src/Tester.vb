@@ -406,7 +406,7 @@ Public Class Tester
             ' quiz is not finished.
             QuizMain.dbTools.TestResultsDA.Update(resDS.TestResults)
 
-            AnswerForm1.SendResponses(IsCorrect, QuestionForm1.QuesItem.a, Correct, Answer, qRow.AnswerGuide)
+            AnswerForm1.SendResponses(IsCorrect, QuestionForm1.QuesItem.Question, Correct, Answer, qRow.AnswerGuide)
             AnswerForm1.Visible = True
             AnswerForm1.BringToFront()
             CompileNewTotals()
