@@ -33,11 +33,20 @@ Public Class Flashcards
 
         qTable = conDS.Questions
         ' These helper columns exist only in memory and carry random order, progress flags and
-        ' sort level. Adding a column name already in the table throws.
-        qTable.Columns.Add("RndCol", GetType(Double))
-        qTable.Columns.Add("Mastered", GetType(Boolean))
-        qTable.Columns.Add("Viewed", GetType(Boolean))
-        qTable.Columns.Add("Lev", GetType(String))
+        ' sort level. Each is added only when missing, since Reviewer or an earlier Flashcards may
+        ' have added it to the same dataset.
+        If Not qTable.Columns.Contains("RndCol") Then
+            qTable.Columns.Add("RndCol", GetType(Double))
+        End If
+        If Not qTable.Columns.Contains("Mastered") Then
+            qTable.Columns.Add("Mastered", GetType(Boolean))
+        End If
+        If Not qTable.Columns.Contains("Viewed") Then
+            qTable.Columns.Add("Viewed", GetType(Boolean))
+        End If
+        If Not qTable.Columns.Contains("Lev") Then
+            qTable.Columns.Add("Lev", GetType(String))
+        End If
 
         QuestionsBS = New BindingSource(conDS, "Questions")
 

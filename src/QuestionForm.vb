@@ -647,6 +647,7 @@ Public Class QuestionForm
                     .Top = 0.5 * AvailHeight
                     .Height = 0.08 * AvailHeight
                     .Width = 0.44 * AvailWidth
+                    .Tag = sExpectedAnswer
                     .Visible = True
                 End With
                 AddHandler txtAnswer.KeyDown, AddressOf SubmitNumber
@@ -1089,8 +1090,16 @@ Public Class QuestionForm
             RaiseEvent AnswerSubmitted(Me.mQuesItem.QuestionID, spScore.IsCorrect, sender.text, sender.tag, 0)
         End If
     End Sub
+    ''' <summary>
+    ''' The Tag holds the expected answer, which may be arithmetic ("5+1"), so it is worked out
+    ''' before the typed number is compared with it. It is reported as the correct answer.
+    ''' </summary>
     Private Sub SubmitNumber(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         If e.KeyCode = System.Windows.Forms.Keys.Enter Then
+            Dim IsCorrect As Boolean = IsNumeric(sender.text) AndAlso _
+                CDbl(sender.text) = CDbl(New DataTable().Compute(sender.tag, ""))
+
+            RaiseEvent AnswerSubmitted(Me.mQuesItem.QuestionID, IsCorrect, sender.text, sender.tag, 0)
         End If
     End Sub
     ''' <summary>

@@ -123,6 +123,8 @@ Public Class QuizMain
                     Cancelled = True
             End Select
         Loop
+        ' Tester, Reviewer and Flashcards save their results under this ID.
+        My.Settings.CurrentStudentID = mStudentID
 
         Application.DoEvents()
 
