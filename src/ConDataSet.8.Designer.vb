@@ -57,6 +57,351 @@ Partial Public Class ConDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "NonFlash"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property QuestionIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQuestionID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property QuestionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQuestion
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Answer1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAnswer1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Answer2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAnswer2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Answer3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAnswer3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Answer4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAnswer4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Answer5Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAnswer5
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property AnswerGuideColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAnswerGuide
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TypeIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTypeID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property AnswerIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAnswerID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property FigureIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFigureID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property SourceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSource
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property FootnoteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFootnote
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CardTypeIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCardTypeID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property YearColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnYear
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property SubjectIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSubjectID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property QuesNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQuesNumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property AuxNumColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAuxNum
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property RandListColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRandList
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ResourceTypeIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnResourceTypeID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TreeKeyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTreeKey
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TestIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTestID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DiffShortColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDiffShort
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CardTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCardType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As NonFlashRow
+            Get
+                Return CType(Me.Rows(index),NonFlashRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event NonFlashRowChanging As NonFlashRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event NonFlashRowChanged As NonFlashRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event NonFlashRowDeleting As NonFlashRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event NonFlashRowDeleted As NonFlashRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Sub AddNonFlashRow(ByVal row As NonFlashRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Function AddNonFlashRow( _
+                    ByVal QuestionID As Integer,  _
+                    ByVal Question As String,  _
+                    ByVal Answer1 As String,  _
+                    ByVal Answer2 As String,  _
+                    ByVal Answer3 As String,  _
+                    ByVal Answer4 As String,  _
+                    ByVal Answer5 As String,  _
+                    ByVal AnswerGuide As String,  _
+                    ByVal TypeID As Integer,  _
+                    ByVal AnswerID As Integer,  _
+                    ByVal FigureID As Integer,  _
+                    ByVal Source As String,  _
+                    ByVal Footnote As String,  _
+                    ByVal CardTypeID As Integer,  _
+                    ByVal Year As Integer,  _
+                    ByVal SubjectID As Integer,  _
+                    ByVal QuesNumber As Integer,  _
+                    ByVal AuxNum As Integer,  _
+                    ByVal RandList As String,  _
+                    ByVal ResourceTypeID As Integer,  _
+                    ByVal TreeKey As String,  _
+                    ByVal TestID As Integer,  _
+                    ByVal DiffShort As String,  _
+                    ByVal CardType As String) As NonFlashRow
+            Dim rowNonFlashRow As NonFlashRow = CType(Me.NewRow,NonFlashRow)
+            Dim columnValuesArray() As Object = New Object() {QuestionID, Question, Answer1, Answer2, Answer3, Answer4, Answer5, AnswerGuide, TypeID, AnswerID, FigureID, Source, Footnote, CardTypeID, Year, SubjectID, QuesNumber, AuxNum, RandList, ResourceTypeID, TreeKey, TestID, DiffShort, CardType}
+            rowNonFlashRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowNonFlashRow)
+            Return rowNonFlashRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function FindByQuestionID(ByVal QuestionID As Integer) As NonFlashRow
+            Return CType(Me.Rows.Find(New Object() {QuestionID}),NonFlashRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As NonFlashDataTable = CType(MyBase.Clone,NonFlashDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New NonFlashDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnQuestionID = MyBase.Columns("QuestionID")
+            Me.columnQuestion = MyBase.Columns("Question")
+            Me.columnAnswer1 = MyBase.Columns("Answer1")
+            Me.columnAnswer2 = MyBase.Columns("Answer2")
+            Me.columnAnswer3 = MyBase.Columns("Answer3")
+            Me.columnAnswer4 = MyBase.Columns("Answer4")
+            Me.columnAnswer5 = MyBase.Columns("Answer5")
+            Me.columnAnswerGuide = MyBase.Columns("AnswerGuide")
+            Me.columnTypeID = MyBase.Columns("TypeID")
+            Me.columnAnswerID = MyBase.Columns("AnswerID")
+            Me.columnFigureID = MyBase.Columns("FigureID")
+            Me.columnSource = MyBase.Columns("Source")
+            Me.columnFootnote = MyBase.Columns("Footnote")
+            Me.columnCardTypeID = MyBase.Columns("CardTypeID")
+            Me.columnYear = MyBase.Columns("Year")
+            Me.columnSubjectID = MyBase.Columns("SubjectID")
+            Me.columnQuesNumber = MyBase.Columns("QuesNumber")
+            Me.columnAuxNum = MyBase.Columns("AuxNum")
+            Me.columnRandList = MyBase.Columns("RandList")
+            Me.columnResourceTypeID = MyBase.Columns("ResourceTypeID")
+            Me.columnTreeKey = MyBase.Columns("TreeKey")
+            Me.columnTestID = MyBase.Columns("TestID")
+            Me.columnDiffShort = MyBase.Columns("DiffShort")
+            Me.columnCardType = MyBase.Columns("CardType")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitClass()
             Me.columnQuestionID = New Global.System.Data.DataColumn("QuestionID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnQuestionID)
