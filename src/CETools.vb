@@ -223,6 +223,13 @@ Public Class CETools
         conDS.Questions.Clear()
         QuestionsDA = GetConDataAdap("SELECT QuestionID, Question, Answer1, Answer2, Answer3, Answer4, Answer5, AnswerGuide, TypeID, AnswerID, FigureID, Source, Footnote, CardTypeID, Year, SubjectID, QuesNumber, AuxNum, RandList, ResourceTypeID, TreeKey, TestID, DiffShort, CardType FROM Questions")
         QuestionsDA.Fill(conDS.Questions)
+
+        ' The excerpt passages that Tester and Reviewer show beside critical reading questions,
+        ' read only, so through the adapter without a command builder.
+        conDS.Excerpts.Clear()
+        ExcerptsDA = GetReadResDataAdap(mContentConnStr, "SELECT QuestionID, Question, Answer1, Answer2, Answer3, Answer4, Answer5, AnswerGuide, TestID, TypeID FROM Questions WHERE TypeID = @TypeID")
+        ExcerptsDA.SelectCommand.Parameters.AddWithValue("@TypeID", QuestionForm.QuestionType.LitExcerpt)
+        ExcerptsDA.Fill(conDS.Excerpts)
     End Sub
 #Region "Next ID functions"
     Public Function GetNextConID(ByVal tablename As String) As Integer
