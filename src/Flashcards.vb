@@ -512,6 +512,9 @@ Public Class Flashcards
         QuestionsBS.Sort = "Lev,RndCol"
         ' After re-sorting, position 0 is the next card to study under the new order.
         QuestionsBS.Position = 0
+        ' The next card starts face up. It can take the marked card's position, and then no
+        ' CurrentChanged is raised to turn it.
+        Side = "Front"
         PanelCard.Invalidate()
         PlotGraph()
     End Sub
@@ -569,12 +572,12 @@ Public Class Flashcards
     End Sub
 
     ''' <summary>
-    ''' Returns the first tracker row with this CardID, or Nothing.
+    ''' Returns this student's tracker row for this CardID, or Nothing.
     ''' </summary>
     Private Function GetExistingCardTrackerRow(ByVal QuestionID As Integer) As ResDataSet.CardTrackerRow
         Dim CardInfo As ResDataSet.CardTrackerRow = Nothing
         For Each CardInfo In resDS.CardTracker.Rows
-            If CardInfo.CardID = QuestionID Then
+            If CardInfo.CardID = QuestionID AndAlso CardInfo.StudentID = mStudentID Then
                 Return CardInfo
             End If
         Next
@@ -678,6 +681,8 @@ Public Class Flashcards
                 CardInfo.Viewed = 0
                 CardInfo.Mastered = 0
             Next
+            ' The cleared rows are written to the database, as a mark is.
+            dbTools.CardTrackerDA.Update(resDS.CardTracker)
             PlotGraph()
         End If
     End Sub
