@@ -689,6 +689,8 @@ Public Class Flashcards
 
     Private Sub QuestionGridToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuestionGridToolStripMenuItem.Click
         With DataGridView1
+            ' The grid lists the cards of the current set.
+            .DataSource = QuestionsBS
             .Dock = DockStyle.Fill
             .Visible = True
             .BringToFront()

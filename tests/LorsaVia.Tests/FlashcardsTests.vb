@@ -171,6 +171,9 @@ Public Class FlashcardsTests
         Find(Of ListView)(cards, "ListViewTypes").Items("Concept").Selected = True
         Assert.Equal("2", TypeBar(cards).Items("ToolStripLabelTotalCards").Text)
         Assert.Equal("Unviewed=2,Viewed=0,Mastered=0", Bars(cards))
+        ' The question grid lists them too.
+        Invoke(cards, "QuestionGridToolStripMenuItem_Click", Nothing, EventArgs.Empty)
+        Assert.Equal(2, Find(Of DataGridView)(cards, "DataGridView1").Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
     End Sub
 
     <Fact>
