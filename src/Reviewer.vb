@@ -83,6 +83,10 @@ Public Class Reviewer
     Private Sub Reviewer_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
         ' Load replaces any StudentID set beforehand with the saved CurrentStudentID.
         mStudentID = My.Settings.CurrentStudentID
+        ' Docked before anything is laid out or painted in them, as Tester does: at the designer's
+        ' small sizes their layouts ask for fonts of size 0, which GDI+ rejects.
+        AnswerForm1.Dock = DockStyle.Fill
+        QuestionForm1.Dock = DockStyle.Fill
         FillTree()
         BuildSet()
     End Sub
@@ -110,10 +114,11 @@ Public Class Reviewer
         resCol.Clear()
 
         ' Keyed by QuestionID as text. Only the first row of each question with a non-null
-        ' Answered is kept. Later duplicates are ignored.
+        ' Answered is kept, of this student's rows only, which GetResultsRow looks up. Later
+        ' duplicates are ignored.
         For Each ResRow In resDS.TestResults.Rows
             If Not resCol.Contains(ResRow.QuestionID.ToString) Then
-                If Not ResRow.IsAnsweredNull Then
+                If Not ResRow.IsAnsweredNull AndAlso ResRow.StudentID = mStudentID Then
                     resCol.Add(ResRow, ResRow.QuestionID.ToString)
                 End If
             End If
@@ -148,7 +153,8 @@ Public Class Reviewer
         ' This filter drops the rows marked with AuxNum 0 above. Every row that passes it has an
         ' entry in resCol, which NewQuestion and BuildTestTable look up without checking.
         QuestionsBS.Filter = "AuxNum>0"
-        QuestionsBS.Sort = "Lev"
+        ' The order the constructor took from settings applies to the new list too.
+        SetBindingSort(ToolStripDropDownButtonOrder.Tag)
 
         DataGridViewQuestions.DataSource = QuestionsBS
         DataGridViewQuestions.Columns("Lev").AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells
@@ -393,8 +399,6 @@ Public Class Reviewer
                 Next
 
             End If
-            QuestionForm1.Dock = DockStyle.Fill
-            AnswerForm1.Dock = DockStyle.Fill
         End If
     End Sub
 

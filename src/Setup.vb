@@ -475,6 +475,9 @@ Public Class Setup
         Next
 
         dbTools.QuestionsDA.Update(conDS.Questions)
+        ' Tester and Reviewer find a test's passage in Excerpts, which is read from the saved
+        ' questions, so it is read again to take in the passages just imported.
+        dbTools.ExcerptsDA.Fill(conDS.Excerpts)
 
     End Sub
 

@@ -423,14 +423,15 @@ Public Class Tester
             i = 1
         End If
         If i <> 0 Then
-            Dim tView As New DataView(CType(resDS.TestResults, DataTable), "TestID=" & CStr(ActiveTestID), "", DataViewRowState.CurrentRows)
+            ' Only this student's rows are counted, as BuildTestTable counts them for the grid.
+            Dim tView As New DataView(CType(resDS.TestResults, DataTable), "TestID=" & CStr(ActiveTestID) & " and StudentID=" & CStr(StudentID), "", DataViewRowState.CurrentRows)
             Dim TotQ As Integer = tView.Count
             With tView
-                .RowFilter = "TestID=" & CStr(ActiveTestID) & " and Answered<>0"
+                .RowFilter = "TestID=" & CStr(ActiveTestID) & " and StudentID=" & CStr(StudentID) & " and Answered<>0"
             End With
             Dim TotA As Integer = tView.Count
             With tView
-                .RowFilter = "TestID=" & CStr(ActiveTestID) & " and Correct=1"
+                .RowFilter = "TestID=" & CStr(ActiveTestID) & " and StudentID=" & CStr(StudentID) & " and Correct=1"
             End With
             Dim TotC As Integer = tView.Count
             SelectedTestRow.Cells("Right").Value = TotC.ToString
