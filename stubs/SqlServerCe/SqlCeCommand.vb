@@ -20,10 +20,6 @@ Namespace System.Data.SqlServerCe
         Private ReadOnly mParameters As SqlCeParameterCollection
         Private mConnection As SqlCeConnection
 
-        Public Sub New()
-            Me.New(String.Empty, Nothing)
-        End Sub
-
         Public Sub New(ByVal commandText As String)
             Me.New(commandText, Nothing)
         End Sub

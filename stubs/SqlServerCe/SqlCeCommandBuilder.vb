@@ -27,12 +27,6 @@ Namespace System.Data.SqlServerCe
             mInner.ConflictOption = ConflictOption.OverwriteChanges
         End Sub
 
-        Public ReadOnly Property DataAdapter As SqlCeDataAdapter
-            Get
-                Return mAdapter
-            End Get
-        End Property
-
         Public Function GetInsertCommand() As SqlCeCommand
             Return Build(Function() mInner.GetInsertCommand())
         End Function

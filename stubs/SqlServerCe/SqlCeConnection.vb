@@ -58,9 +58,6 @@ Namespace System.Data.SqlServerCe
         Private mConnectionString As String = String.Empty
         Private mDataSource As String = String.Empty
 
-        Public Sub New()
-        End Sub
-
         Public Sub New(ByVal connectionString As String)
             Me.ConnectionString = connectionString
         End Sub

@@ -14,9 +14,6 @@ Namespace System.Data.SqlServerCe
     Public NotInheritable Class SqlCeDataAdapter
         Inherits DbDataAdapter
 
-        Public Sub New()
-        End Sub
-
         Public Sub New(ByVal selectCommand As SqlCeCommand)
             Me.SelectCommand = selectCommand
         End Sub
