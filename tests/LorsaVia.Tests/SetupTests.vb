@@ -47,7 +47,10 @@ Public Class SetupTests
         Assert.Equal("Contents.sdf,Results.sdf", Listed("FolderViewConn"))
 
         ToolItem("ToolStrip2", "ToolStripButtonCreateContent").PerformClick()
-        ToolItem("ToolStrip2", "ToolStripTextBoxFilename").Text = "Biology"
+        ' The name is typed into the box the prompt shows, which must have room for it.
+        Dim box As TextBox = CType(ToolItem("ToolStrip2", "ToolStripTextBoxFilename"), ToolStripTextBox).TextBox
+        Assert.True(box.Width > 50)
+        box.Text = "Biology"
         ToolItem("ToolStrip2", "ToolStripButtonCreate").PerformClick()
         Assert.Equal("Biology.sdf,Contents.sdf,Results.sdf", Listed("FolderViewConn"))
 
