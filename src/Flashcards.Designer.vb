@@ -340,7 +340,7 @@ Partial Class Flashcards
         Me.TableLayoutPanelCards.ColumnCount = 2
         Me.TableLayoutPanelCards.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 70.0!))
         Me.TableLayoutPanelCards.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 30.0!))
-        Me.TableLayoutPanelCards.Controls.Add(Me.Chart1, 0, 2)
+        Me.TableLayoutPanelCards.Controls.Add(Me.Chart1, 1, 2)
         Me.TableLayoutPanelCards.Controls.Add(Me.ButtonNeedsWork, 1, 1)
         Me.TableLayoutPanelCards.Controls.Add(Me.ButtonMastered, 1, 0)
         Me.TableLayoutPanelCards.Controls.Add(Me.PanelCard, 0, 0)
