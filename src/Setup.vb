@@ -799,7 +799,8 @@ Public Class Setup
         ToolStripLabelPrompt.Visible = True
         ToolStripLabelPrompt.Text = Prompt
         ToolStripTextBoxFilename.Visible = True
-        ' Under Mono a box hidden before the first layout comes back 0 px wide until its width is set again.
+        ' Under Mono a box hidden before the first layout comes back 0 px wide until its width
+        ' is set again.
         ToolStripTextBoxFilename.Width = 100
         ToolStripButtonCreate.Visible = True
     End Sub

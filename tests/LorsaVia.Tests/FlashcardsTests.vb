@@ -183,7 +183,8 @@ Public Class FlashcardsTests
         Begin(cards)
         Assert.Equal("Front", Faces(cards))
         ' The progress chart has its own cell, under the mark buttons, not over the card.
-        Assert.Equal(New TableLayoutPanelCellPosition(1, 2), Find(Of TableLayoutPanel)(cards, "TableLayoutPanelCards").GetPositionFromControl(Find(Of Chart)(cards, "Chart1")))
+        Assert.Equal(New TableLayoutPanelCellPosition(1, 2),
+            Find(Of TableLayoutPanel)(cards, "TableLayoutPanelCards").GetPositionFromControl(Find(Of Chart)(cards, "Chart1")))
         ' The marks wait for the back.
         Find(Of Button)(cards, "ButtonMastered").PerformClick()
         Assert.Empty(Saved(7))
