@@ -182,10 +182,10 @@ Public Class AnswerForm
 
         ' Sizes are in pixels, scaled from each control's height. At design size a 43 px test
         ' label gives a 6.45 px header. A 53 px question box gives 8.48 px content. A 10 px label
-        ' gives 8 px.
-        HF = New Font(mHeaderFont.FontFamily, 0.15 * LabelTestInfo.Height, mHeaderFont.Style, GraphicsUnit.Pixel)
-        CF = New Font(mContentFont.FontFamily, 0.16 * WelvevioBoxQuestion.Height, mContentFont.Style, GraphicsUnit.Pixel)
-        LF = New Font(mLabelFont.FontFamily, 0.8 * LabelQuestion.Height, mLabelFont.Style, GraphicsUnit.Pixel)
+        ' gives 8 px. A row squeezed to 0 px still gets 1 px, as a Font needs a size above 0.
+        HF = New Font(mHeaderFont.FontFamily, Math.Max(1, 0.15 * LabelTestInfo.Height), mHeaderFont.Style, GraphicsUnit.Pixel)
+        CF = New Font(mContentFont.FontFamily, Math.Max(1, 0.16 * WelvevioBoxQuestion.Height), mContentFont.Style, GraphicsUnit.Pixel)
+        LF = New Font(mLabelFont.FontFamily, Math.Max(1, 0.8 * LabelQuestion.Height), mLabelFont.Style, GraphicsUnit.Pixel)
 
         'Test name and logo
         PictureBoxLogo.SizeMode = PictureBoxSizeMode.Zoom
@@ -213,7 +213,7 @@ Public Class AnswerForm
         WelvevioBoxAnswerGuide.NewText(mAnswerGuide)
 
         'Feedback
-        LabelFeedback.Font = New Font(mLabelFont.FontFamily, 0.8 * LabelFeedback.Height, mLabelFont.Style, GraphicsUnit.Pixel)
+        LabelFeedback.Font = New Font(mLabelFont.FontFamily, Math.Max(1, 0.8 * LabelFeedback.Height), mLabelFont.Style, GraphicsUnit.Pixel)
 
         'Correct answer
         LabelCorAns.Font = LF

@@ -144,8 +144,9 @@ Public Class CETools
 
     ''' <summary>
     ''' Returns the text after the last "=" of the first "Data Source=" segment, trimmed of spaces
-    ''' and single quotes. For example, "Data Source='C:\q.sdf';Max Database Size=2048" gives
-    ''' "C:\q.sdf". With no such segment it returns an empty string.
+    ''' and single quotes, with the quotes MakeConnStr doubled made single again. For example,
+    ''' "Data Source='C:\q.sdf';Max Database Size=2048" gives "C:\q.sdf". With no such segment it
+    ''' returns an empty string.
     ''' </summary>
     Public Function PathFromString(ByVal connStr As String)
         Dim kvpList() As String = Split(connStr, ";")
@@ -153,7 +154,7 @@ Public Class CETools
         For pCnt As Integer = 0 To kvpList.Count - 1
             If kvpList(pCnt).IndexOf("Data Source=", StringComparison.CurrentCultureIgnoreCase) >= 0 Then
                 Dim src() As String = Split(kvpList(pCnt), "=")
-                Return src(src.Count - 1).Trim(" "c, "'"c)
+                Return Replace(src(src.Count - 1).Trim(" "c, "'"c), "''", "'")
             End If
         Next
 
@@ -363,7 +364,7 @@ Public Class CETools
     End Function
     Public Function GetReadResDataAdap(ByVal CmdText As String) As SqlCeDataAdapter
 
-        Return GetCEDataAdap(mResultsConnStr, CmdText)
+        Return GetReadResDataAdap(mResultsConnStr, CmdText)
     End Function
 
     ''' <summary>
@@ -467,10 +468,12 @@ Public Class CETools
             If My.Computer.FileSystem.FileExists(cPath) Then
                 Me.ContentFilePath = cPath
                 My.Settings.ContentConnStr = Me.ContentConnStr
+                mContentValid = True
             End If
             If My.Computer.FileSystem.FileExists(rPath) Then
                 Me.ResultsFilePath = rPath
                 My.Settings.ResultsConnStr = Me.ResultsConnStr
+                mResultsValid = True
             End If
         End If
 

@@ -27,12 +27,13 @@ Public Class CardCleanup
     ''' <summary>
     ''' Distinct labels are keyed without regard to case. Rows whose label contains a shorter label
     ''' get the shorter one. For example, "Irregular Verb" next to "verb" becomes "verb", in lower
-    ''' case.
+    ''' case. Labels are collected longest first, so a label is replaced only before the shorter
+    ''' labels it takes are replaced in turn.
     ''' </summary>
     Private Sub DoEmbedded()
         Dim ctList As Collection = New Collection
 
-        For Each qbIn As DataRowView In QBS
+        For Each qbIn As DataRowView In QBS.Cast(Of DataRowView).OrderByDescending(Function(v) v("CardType").ToString.Length)
             Dim qRow As ConDataSet.QuestionsRow = qbIn.Row
             If Not qRow.IsCardTypeNull Then
                 If Not ctList.Contains(qRow.CardType) Then ctList.Add(qRow.CardType, qRow.CardType)

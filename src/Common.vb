@@ -63,7 +63,8 @@ Module Common
         Dim theText As String = String.Empty
         ' Nothing gives an empty string.
         If S IsNot Nothing Then
-            Dim remainingText As String = S
+            ' The <chr>###</chr> form is read as <chr###>.
+            Dim remainingText As String = Replace(Replace(S, "<chr>", "<chr"), "</chr>", ">")
             Dim MyRegex As New System.Text.RegularExpressions.Regex("<[^<]*>")
             Dim m1 As System.Text.RegularExpressions.Match = MyRegex.Match(remainingText)
             While (m1.Success())
@@ -74,8 +75,8 @@ Module Common
                 remainingText = parts(1)                                    ' split part1 is text remaining
                 Dim tagtext As String = m1.Value                            ' matched run of charactes inside < >
                 Dim nextLetter As String = String.Empty                     ' this will be big letter from Windoze Font
-                ' Only tags shaped <chrNNN> convert, so <chr65> becomes "A"; other tags stay as
-                ' written, and a non-numeric or out-of-range number throws.
+                ' Only tags shaped <chrNNN> (or <chr>NNN</chr>) convert, so <chr65> becomes "A";
+                ' other tags stay as written, and a non-numeric or out-of-range number throws.
                 If tagtext.Contains("<chr") Then
                     tagtext = Replace(tagtext, "<chr", "")
                     tagtext = Replace(tagtext, ">", "")

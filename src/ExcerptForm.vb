@@ -48,14 +48,14 @@ Public Class ExcerptForm
             WelvevioBox1.NewExcerpt(LitEx)
             Dim rec As Rectangle = Me.ClientRectangle
             ' Example: a width of 683 gives 12.4, so the box gets size 11 and the title 12. Widths
-            ' over 880 reach the cap of 16. Below about 31 pixels the box size rounds to 0, which
-            ' the Font constructor rejects.
+            ' over 880 reach the cap of 16. Below about 31 pixels, as when minimized, the sizes
+            ' would round to 0, which the Font constructor rejects, so they stay at least 1.
             Dim demisize As Single = rec.Width / 55                                             'This makes the points insize the picturebox rectangle
             If demisize > 16 Then
                 demisize = 16
             End If
-            WelvevioBox1.Font = New Font("Times New Roman", CInt(0.9 * demisize), System.Drawing.FontStyle.Regular)
-            LabelTitle.Font = New Font("Arial", CInt(demisize), System.Drawing.FontStyle.Bold)
+            WelvevioBox1.Font = New Font("Times New Roman", Math.Max(1, CInt(0.9 * demisize)), System.Drawing.FontStyle.Regular)
+            LabelTitle.Font = New Font("Arial", Math.Max(1, CInt(demisize)), System.Drawing.FontStyle.Bold)
 
             Dim mTitleline As String = String.Empty
             Dim extitle As String = String.Empty

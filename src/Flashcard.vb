@@ -240,10 +240,10 @@ Public Class Flashcard
         Dim PageRect As New RectangleF((CardLoc.Left + mGutterToWidthRatio * CardLoc.Width) * 72, (CardLoc.Top + mGutterToWidthRatio * CardLoc.Width) * 72, (CardLoc.Width - 2 * mGutterToWidthRatio * CardLoc.Width) * 72, (CardLoc.Height - 2 * mGutterToWidthRatio * CardLoc.Width) * 72)
         g.FillRectangle(Brushes.White, PageRect)
         Dim LogoHeight = CInt(72 * mLogoToHeightRatio * CardLoc.Height)
-        Dim LogoWidth = CInt(LogoHeight * Logo.Width / Logo.Height)
+        Dim LogoWidth = If(mLogo Is Nothing, 0, CInt(LogoHeight * Logo.Width / Logo.Height))
         ' The logo sits in the bottom-right corner inside gutter and bleed, its width kept to the
-        ' image's aspect ratio; for a 2 inch card and ratio 0.15 the height is CInt(21.6) = 22
-        ' points.
+        ' image's aspect ratio (0 without a logo); for a 2 inch card and ratio 0.15 the height is
+        ' CInt(21.6) = 22 points.
         Dim LogoRect As New RectangleF(72 * (CardLoc.Left + CardLoc.Width * (1 - mBleedToWidthRatio - mGutterToWidthRatio)) - LogoWidth, 72 * (CardLoc.Top + CardLoc.Height - CardLoc.Width * (mBleedToWidthRatio + mGutterToWidthRatio)) - LogoHeight, LogoWidth, LogoHeight)
         If Not mLogo Is Nothing AndAlso TypeOf (mLogo) Is Image Then g.DrawImage(mLogo, LogoRect)
         ' Setting through the property keeps the default image for later cards and raises
@@ -292,6 +292,11 @@ Public Class Flashcard
         If mShowBorder Then
             g.DrawRectangle(BorderPen, PageRect.Left, PageRect.Top, PageRect.Width, PageRect.Height)
         End If
+        StripeFont.Dispose()
+        BodyFont.Dispose()
+        FrameP.Dispose()
+        SBrush.Dispose()
+        BorderPen.Dispose()
     End Sub
     ''' <summary>
     ''' Draws the back face in the same inch-to-point scheme as PrintFront, with the stripe on the
@@ -305,6 +310,8 @@ Public Class Flashcard
         Dim BodyFont As New Font(mBackFont, 72 * CardLoc.Height * mBodyFontToCardRatio, System.Drawing.FontStyle.Regular, GraphicsUnit.Point)
         Dim SourceFont As New Font(mSourceFont, 72 * CardLoc.Height * mSourceFontToCardHeight, System.Drawing.FontStyle.Regular, GraphicsUnit.Point)
         Dim DFont As New Font(mDiffFont, 72 * CardLoc.Width * mStripeFontToStripeHeight * mStripeToWidthRatio, FontStyle.Bold, GraphicsUnit.Point)
+        ' Measured in points, the unit every length below is in.
+        GSet(g)
         Dim DifSz = g.MeasureString(Difficulty, DFont)
         ' The replacement runs before NoChr, so NoChr receives the <chr8212> form.
         stripe = Replace(stripe, "<sym-Symbol-F0BE>", "<chr8212>")
@@ -342,7 +349,7 @@ Public Class Flashcard
         g.FillRectangle(SBrush, BR)
 
         ' The title box is shortened by the difficulty label's height so the two do not overlap.
-        BR = New Rectangle(72 * mBleedToWidthRatio * CardLoc.Width, 0, (PageRect.Height - 2 * 72 * mBleedToWidthRatio * CardLoc.Width - 72 * DifSz.Height / g.DpiY), (mStripeToWidthRatio + mBleedToWidthRatio) * CardLoc.Width * 72)
+        BR = New Rectangle(72 * mBleedToWidthRatio * CardLoc.Width, 0, (PageRect.Height - 2 * 72 * mBleedToWidthRatio * CardLoc.Width - DifSz.Height), (mStripeToWidthRatio + mBleedToWidthRatio) * CardLoc.Width * 72)
         ' vbProperCase capitalises the first letter of each word of the stripe title.
         PutText(g, StripeFont, StrConv(stripe, vbProperCase), HorizontalAlignment.Center, VerticalAlignment.Middle, BR)
 
@@ -376,6 +383,13 @@ Public Class Flashcard
         If mShowBorder Then
             g.DrawRectangle(BorderPen, PageRect.Left, PageRect.Top, PageRect.Width, PageRect.Height)
         End If
+        StripeFont.Dispose()
+        BodyFont.Dispose()
+        SourceFont.Dispose()
+        DFont.Dispose()
+        SBrush.Dispose()
+        FrameP.Dispose()
+        BorderPen.Dispose()
     End Sub
     ''' <summary>
     ''' Lays out and draws marked-up text inside LocRect. Parse, Place and the drawing loop all work
@@ -412,13 +426,16 @@ Public Class Flashcard
                         ' A word gap is WordSpacing / 10 points, so the default 20 gives 2 points.
                         CurX += SizeF.Width + mWordSpacing / 10
                     Else
-                        ' Pieces of one word split by tags advance by the inked extent from
-                        ' SMeasure rather than the layout width, so they sit close together.
-                        CurX += TChunk.RectangleF.Left + TChunk.RectangleF.Width + mWordSpacing / 10
+                        ' Pieces of one word split by tags advance as Place laid them out, by
+                        ' InterChunkSpace and no word gap, so they sit close together.
+                        CurX += SizeF.Width + mInterChunkSpace
                     End If
                     CurrentRow = TChunk.TextRow
+                    cFont.Dispose()
+                    Pen1.Dispose()
                 Next
             End If
+            FrameP.Dispose()
         End If
     End Sub
     ''' <summary>
@@ -444,6 +461,8 @@ Public Class Flashcard
             Dim Pen1 = New Pen(Color.Gray, 0.1)
             Dim SizeF = g.MeasureString(TChunk.Text, cFont)
             X += SizeF.Width
+            cFont.Dispose()
+            Pen1.Dispose()
 
             If TChunk.TrailingSpace Then
                 X += mWordSpacing / 10
@@ -527,8 +546,11 @@ Public Class Flashcard
 
         '***************************************
 
-        Dim LastChunk As TextChunk = tChunks.Item(tChunks.Count)
-        LastChunk.TrailingSpace = False
+        ' Text of spaces alone gives no chunks.
+        If tChunks.Count > 0 Then
+            Dim LastChunk As TextChunk = tChunks.Item(tChunks.Count)
+            LastChunk.TrailingSpace = False
+        End If
         Dim tRegex As New Regex("<[^<]*>")
 
 
@@ -661,6 +683,7 @@ Public Class Flashcard
                 If Super Or Sub1 Then SChunk.Size *= 0.7
                 Dim tStringFont As New Font(Chunk.Family, SChunk.Size, SChunk.FontStyle, GraphicsUnit.Point)
                 SChunk.RectangleF = (SMeasure(SChunk.Text, tStringFont))
+                tStringFont.Dispose()
                 If Sub1 Then
                     ' Y here is only an offset from the line top; Place adds the row position
                     ' later. Subscripts drop by 0.65 of their height and superscripts rise by
@@ -696,6 +719,7 @@ Public Class Flashcard
         ' measurement.
         Dim SF1 As SizeF = testgraphics.MeasureString(S, F, New SizeF(testbm.Width, testbm.Height))
 
+        testgraphics.Dispose()
         testbm.Dispose()
 
         Dim R As Single = 5 ' X coordinate of right Boundry
@@ -735,6 +759,7 @@ Public Class Flashcard
                     If P.R < 255 Then MatchFound = True
                 Next
             Loop Until (MatchFound = True) Or R < 2
+            G.Dispose()
             bm.Dispose()
         End If
         ' Pixels become points by 72 / dpi; at 96 dpi, 40 pixels give 30 points.
@@ -751,14 +776,14 @@ Public Class Flashcard
     End Sub
 
     ''' <summary>
-    ''' Reads H as upper-case hexadecimal, most significant digit first; "1F" gives 1 * 16 + 15 =
-    ''' 31.
+    ''' Reads H as hexadecimal in either case, most significant digit first; "1F" gives 1 * 16 + 15
+    ''' = 31.
     ''' </summary>
     Private Function CvtHex(ByVal H As String) As Integer
         Dim Ans As Integer = 0
         For X As Integer = 1 To H.Length
             Dim G As String = H.Substring(X - 1, 1)
-            Dim Z As Integer = (InStr("0123456789ABCDEF", G) - 1) * 16 ^ (H.Length - X)
+            Dim Z As Integer = (InStr("0123456789ABCDEF", G.ToUpper) - 1) * 16 ^ (H.Length - X)
             Ans += Z
         Next
         Return Ans
@@ -836,6 +861,7 @@ Public Class Flashcard
         Dim PointA82 As New PointF(StartX + Width - GutterWidth * 72 + 9, StartY + Height - (GutterWidth + BleedWidth) * 72)
         g.DrawLine(FrameP, PointA71, PointA72)
         g.DrawLine(FrameP, PointA81, PointA82)
+        FrameP.Dispose()
 
     End Sub
 

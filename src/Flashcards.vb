@@ -360,8 +360,9 @@ Public Class Flashcards
             If Not DR.IsTreeKeyNull AndAlso DR.TreeKey.Length >= 3 Then
                 Dim CurrentTreeKey As String = DR.TreeKey.Substring(0, 3)
                 ' The first key segment picks the stripe colour after its slash is removed, e.g.
-                ' "03/" gives 2 (Green). StripeColors holds ten entries, so indexes 0 to 9.
-                StripeNumber = CType(Replace(CurrentTreeKey, "/", ""), Integer) - 1
+                ' "03/" gives 2 (Green). StripeColors holds ten entries, so the colours repeat from
+                ' "11/" on, and "00/" takes the last.
+                StripeNumber = (CType(Replace(CurrentTreeKey, "/", ""), Integer) + 9) Mod 10
                 Dim DROutline As ConDataSet.OutlinesRow = GetOutlineItem(DR.Year, DR.SubjectID, CurrentTreeKey)
                 If Not DROutline Is Nothing Then
                     myText = DROutline.Topic
@@ -437,6 +438,8 @@ Public Class Flashcards
                     Dim CenterY As Integer = CType(e.Graphics.VisibleClipBounds.Height * 0.75 - Size.Height / 2, Integer)
                     Dim Brush As New SolidBrush(Color.Black)
                     e.Graphics.DrawString(mymsg, myFont, Brush, New System.Drawing.PointF(CenterX, CenterY))
+                    myFont.Dispose()
+                    Brush.Dispose()
                 End If
             End With
 
@@ -521,8 +524,8 @@ Public Class Flashcards
 
     Private Sub ReRand()
         Randomize()
-        For Levels As Integer = 0 To QuestionsBS.Count - 1
-            Dim DR As DataRow = QuestionsBS(0).row
+        ' The rows are taken first: each new value moves its row in the sorted list.
+        For Each DR As DataRow In QuestionsBS.List.Cast(Of DataRowView).Select(Function(v) v.Row).ToList
             DR!RndCol = Rnd()
         Next
     End Sub
@@ -596,7 +599,7 @@ Public Class Flashcards
             CardInfo = resDS.CardTracker.NewCardTrackerRow
             With CardInfo
                 .CardTrackerID = dbTools.GetNextResID("CardTracker")
-                .StudentID = My.Settings.CurrentStudentID
+                .StudentID = mStudentID
                 .CardID = QuestionID
                 .Viewed = 0
                 .Mastered = 0

@@ -27,8 +27,9 @@ Public Class Question
 
     ''' <summary>
     ''' qqRow is untyped, so every member is looked up by name at run time, and a row lacking one
-    ''' throws then. A null AnswerID or TreeKey falls back to 0 or an empty string. Key2, Key3,
-    ''' TestTypeID, FigurePath and LitExcerpt stay unset.
+    ''' throws then. A null AnswerID or TreeKey falls back to 0 or an empty string, and a null
+    ''' Source leaves Reference Nothing. Key2, Key3, TestTypeID, FigurePath and LitExcerpt stay
+    ''' unset.
     ''' </summary>
     Public Sub New(ByVal qqRow)
         mQuestionID = qqRow.QuestionID
@@ -47,7 +48,8 @@ Public Class Question
         If Not qqRow.IsTreeKeyNull Then mKey1 = qqRow.TreeKey
         ' This constructor never reads a USADID from the row; it is always 0.
         mUSADID = 0
-        mReference = Reference
+        ' The row keeps the reference under Source.
+        If Not qqRow.IsSourceNull Then mReference = qqRow.Source
         mFootnote = qqRow.Footnote
         mTestTreeID = String.Empty
         ' TestTreeID takes the same TreeKey as Key1 here.

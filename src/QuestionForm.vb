@@ -528,8 +528,9 @@ Public Class QuestionForm
                     .Tag = New MultTag("True", TrueFalse, TrueFalse = "True", 0)
                     .Visible = True
                 End With
-                ' Button0 and Button1 already carry ButtonHandler from CreateControls.
-                ' FirstHandler keeps the extra invocations from raising the event again.
+                ' Button0 and Button1 already carry ButtonHandler from CreateControls, so one is
+                ' detached first and each build leaves them with one.
+                RemoveHandler Bn0.Click, AddressOf ButtonHandler
                 AddHandler Bn0.Click, AddressOf ButtonHandler
 
                 Dim Bn1 As System.Windows.Forms.Button = Me.Controls("Button1")
@@ -544,6 +545,7 @@ Public Class QuestionForm
                     .Tag = New MultTag("False", TrueFalse, TrueFalse = "False", 0)
                     .Visible = True
                 End With
+                RemoveHandler Bn1.Click, AddressOf ButtonHandler
                 AddHandler Bn1.Click, AddressOf ButtonHandler
 
                 Dim k As Integer
@@ -672,7 +674,7 @@ Public Class QuestionForm
                 Choices.Add(mQuesItem.Answer5)
 
                 Dim i As Integer = 1
-                Do While i < Choices.Count
+                Do While i <= Choices.Count
                     If Choices.Item(i).trim.length = 0 Then
                         Choices.Remove(i)
                     Else
@@ -681,7 +683,7 @@ Public Class QuestionForm
                 Loop
 
                 'The first letter of the chosen statement tells whether it is true or false
-                Dim sStatement As String = Choices.Item(r.Next(1, Choices.Count))
+                Dim sStatement As String = Choices.Item(r.Next(1, Choices.Count + 1))
                 ' The first character of the statement is a true/false marker and is removed
                 ' before the statement is shown. "TThe sky is blue" shows "The sky is blue" with
                 ' True as the answer.
@@ -718,6 +720,7 @@ Public Class QuestionForm
                     .Tag = New MultTag("True", TrueFalse, TrueFalse = "True", 0)
                     .Visible = True
                 End With
+                RemoveHandler Bn0.Click, AddressOf ButtonHandler
                 AddHandler Bn0.Click, AddressOf ButtonHandler
 
                 Dim Bn1 As System.Windows.Forms.Button = Me.Controls("Button1")
@@ -732,6 +735,7 @@ Public Class QuestionForm
                     .Tag = New MultTag("False", TrueFalse, TrueFalse = "False", 0)
                     .Visible = True
                 End With
+                RemoveHandler Bn1.Click, AddressOf ButtonHandler
                 AddHandler Bn1.Click, AddressOf ButtonHandler
 
                 Dim k As Integer
@@ -827,6 +831,11 @@ Public Class QuestionForm
                         .Tag = MC
                         .Visible = True
                     End With
+                Next
+                ' The buttons and boxes past the last choice are hidden, as for type 1.
+                For j = Choices.Count To 4
+                    Me.Controls("Button" & j).Visible = False
+                    Me.Controls("Answer" & j).Visible = False
                 Next
 
                 Me.Controls("welvevioExcerptBox").Visible = False
@@ -1152,8 +1161,10 @@ Public Class QuestionForm
             Else
                 Dim p As New Pen(Color.Black, 2)
                 g.DrawEllipse(p, 0, TopOffset, SideLength, SideLength)
+                p.Dispose()
             End If
         Next
+        g.Dispose()
     End Sub
     ''' <summary>
     ''' Builds a single chain of nodes: the subject, then one node nested under the previous one for

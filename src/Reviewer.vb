@@ -81,8 +81,8 @@ Public Class Reviewer
         e.Cancel = True
     End Sub
     Private Sub Reviewer_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
-        ' Load replaces any StudentID set beforehand with the saved CurrentStudentID.
-        mStudentID = My.Settings.CurrentStudentID
+        ' The saved CurrentStudentID is taken when no StudentID was set beforehand.
+        If mStudentID = 0 Then mStudentID = My.Settings.CurrentStudentID
         ' Docked before anything is laid out or painted in them, as Tester does: at the designer's
         ' small sizes their layouts ask for fonts of size 0, which GDI+ rejects.
         AnswerForm1.Dock = DockStyle.Fill
@@ -229,9 +229,9 @@ Public Class Reviewer
         For Each OutRow As ConDataSet.OutlinesRow In conDS.Outlines.Rows
             If OutRow.SubjectID = SubInfo.SubjectID Then
                 Dim O As New OutlineItem(OutRow.OutlineID, OutRow.TreeKey, OutRow.Topic, OutRow.Year, OutRow.SubjectID)
-                ' Collection.Add throws if two outline rows of this subject share a TreeKey, such
-                ' as the same key in two years.
-                Outlines.Add(O, OutRow.TreeKey)
+                ' Outlines are keyed by TreeKey and the first row wins, as in Tester: two rows of
+                ' this subject can share a key, such as the same key in two years.
+                If Not Outlines.Contains(OutRow.TreeKey) Then Outlines.Add(O, OutRow.TreeKey)
             End If
         Next
         PlotGraph()
@@ -648,10 +648,9 @@ Public Class Reviewer
         If r = DialogResult.Yes Then
 
             ' Clearing sets ReviewHistory to null and puts each listed question back to level 0.
-            ' The Correct flag is left as it is.
-            For Cnt = 0 To QuestionsBS.Count - 1
-
-                Dim row As DataRow = QuestionsBS(Cnt).row
+            ' The Correct flag is left as it is. The rows are taken first: in Level order each
+            ' new Lev moves its row in the list.
+            For Each row As DataRow In QuestionsBS.List.Cast(Of DataRowView).Select(Function(v) v.Row).ToList
 
                 Dim QID As Integer = CInt(row("QuestionID"))
 

@@ -430,7 +430,7 @@ Public Class Setup
                         End If
                     End If
 
-                    If r.Table.Columns.Contains("CardTypes") Then
+                    If r.Table.Columns.Contains("CardTypeID") Then
                         If Not IsDBNull(r("CardTypeID")) Then
                             .CardTypeID = r("CardTypeID")
                         End If
@@ -603,7 +603,7 @@ Public Class Setup
         OFD.CustomPlaces.Add(My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData)
         OFD.CustomPlaces.Add(My.Computer.FileSystem.SpecialDirectories.MyDocuments)
 
-        If My.Computer.FileSystem.FileExists(My.Settings.ResultsConnStr) Then
+        If My.Computer.FileSystem.FileExists(dbTools.PathFromString(My.Settings.ResultsConnStr)) Then
             Dim fi As System.IO.FileInfo = My.Computer.FileSystem.GetFileInfo(dbTools.PathFromString(My.Settings.ResultsConnStr))
 
             OFD.InitialDirectory = fi.DirectoryName

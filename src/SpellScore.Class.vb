@@ -90,7 +90,7 @@ Public Class SpellScore
 #Region "Spell check"
     Private Function Correct(ByVal Att As String, ByVal Tar As String, ByVal Level As SpellingLevels) As Boolean
         Dim dblhit, dblmax As Integer
-        Dim dblmin As Single = 1.0
+        Dim dblmin As Double = 1.0
         ' A Nothing attempt or target throws here.
         Att = Att.ToLower : Tar = Tar.ToLower
 

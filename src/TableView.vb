@@ -12,12 +12,13 @@ Public Class TableView
             ' Any source that is not a BindingSource gives Nothing here, leaving the navigator
             ' unbound.
             BindingNavigator1.BindingSource = TryCast(value, BindingSource)
-            ' A DataTable gets its own BindingSource so the navigator can still count, add and
-            ' delete.
+            ' A DataTable gets its own BindingSource, shared by grid and navigator, so the navigator
+            ' can still count, add and delete the grid's current row.
             If TypeOf (value) Is DataTable Then
                 Dim bs As New BindingSource
                 bs.DataSource = value
                 bs.RemoveFilter()
+                MyDataGridView.DataSource = bs
                 BindingNavigator1.BindingSource = bs
             End If
         End Set

@@ -57,9 +57,8 @@ Public Class Tester
 
         ToolStripButtonStart.Text = "Begin"
 
-        ' All result filters and new result rows use StudentID, taken from settings here; the
-        ' value passed to the constructor goes to mStudentID, which those filters do not read.
-        StudentID = My.Settings.CurrentStudentID
+        ' All result filters and new result rows use StudentID, the one passed to the constructor.
+        StudentID = mStudentID
         ShowWeb()
         FillTree()
 
@@ -117,6 +116,10 @@ Public Class Tester
 
     Private Sub BuildTestTable(ByVal TestSetID As Integer)
         Dim aTestView As DataView
+        ' The grid's rows and the question filter are replaced below, so the test begun before is
+        ' let go and Begin sets up the chosen test afresh.
+        ActiveTestID = 0
+        SelectedTestRow = Nothing
         DataGridViewTests.DataSource = Nothing
         TestsBS.Filter = "TestSetID=" & CStr(TestSetID)
         TestTable.Rows.Clear()
@@ -224,8 +227,9 @@ Public Class Tester
         Dim TestID As Integer = CInt(SelectedTestRow.Cells("TestID").Value)
         Dim testRow As ConDataSet.TestsRow = conDS.Tests.FindByTestID(TestID)
 
-        ' Results, the title and Outlines are rebuilt only when a different test is chosen.
-        ' Clicking Begin again on the same test just toggles between help and quiz.
+        ' Results, the title and Outlines are rebuilt only when a different test is chosen, or
+        ' the set is chosen again. Clicking Begin again on the same test just toggles between
+        ' help and quiz.
         If TestID <> ActiveTestID Then
             ActiveTestID = TestID
             PopulateTestResults(testRow.TestID)
@@ -444,7 +448,7 @@ Public Class Tester
             If TotA > 0 Then
                 dblPct = TotC / TotA
             End If
-            ToolStripLabelTargetScore.Text = TotC.ToString & "/" & TotA.ToString & "  " & Format(dblPct, "### %")
+            ToolStripLabelTargetScore.Text = TotC.ToString & "/" & TotA.ToString & "  " & Format(dblPct, "##0 %")
             QuizPct = dblPct
         End If
     End Sub

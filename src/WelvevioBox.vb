@@ -115,8 +115,14 @@ Public Class WelvevioBox
 
             Select Case StartTag
                 Case "<i>", "<b>", "<u>"
-                    fstyle = rtBox.SelectionFont.Style + NewStyle
-                    rtBox.SelectionFont = New Font(fname, fsize, fstyle)
+                    ' A span can hold several fonts, such as italics inside bold, so the style is
+                    ' added a character at a time.
+                    Dim spanStart As Integer = rtBox.SelectionStart
+                    For c As Integer = spanStart To spanStart + rtBox.SelectionLength - 1
+                        rtBox.Select(c, 1)
+                        fstyle = rtBox.SelectionFont.Style Or NewStyle
+                        rtBox.SelectionFont = New Font(fname, fsize, fstyle)
+                    Next
                 Case "<sup>"    'special handling for superscript and subscript characters
                     Dim superfsize As Single = 0.6 * fsize
                     rtBox.SelectionFont = New Font(fname, superfsize, fstyle)
@@ -151,7 +157,8 @@ Public Class WelvevioBox
     ''' </summary>
     Public Sub NewText(ByVal Value As String)                                       'Put new, unformatted text in control
 
-        ' First convert characters into unicode characters
+        ' First convert characters into unicode characters, reading <chr>945</chr> as <chr945>
+        Value = Replace(Replace(Value, "<chr>", "<chr"), "</chr>", ">")
         While InStr(Value, "<chr") <> 0
             Dim chrini As Integer = InStr(Value, "<chr")                              ' Point to start of replacement string 
             Dim chrendb As Integer = InStr(chrini, Value, ">")                        '... and to its terminating ">"
@@ -202,7 +209,7 @@ Public Class WelvevioBox
         rtBox.Rtf = Replace(rtBox.Rtf, "<br />", "\par ")
         rtBox.Rtf = Replace(rtBox.Rtf, "\par\par", "\par ")
         rtBox.Rtf = Replace(rtBox.Rtf, "<sarrow>", "\u8594?")        'used for <is> in comparing numbers, replace with rightarrow
-        rtBox.Rtf = Replace(rtBox.Rtf, "<delta>", "\u916?")          'Greek lowercase delta
+        rtBox.Rtf = Replace(rtBox.Rtf, "<delta>", "\u916?")          'Greek capital delta
         rtBox.Rtf = Replace(rtBox.Rtf, "<mu>", "\u956?")             'Greek lowercase mu
         rtBox.Rtf = Replace(rtBox.Rtf, "<lambda>", "\u955?")         'Greek lowercase lambda
         rtBox.Rtf = Replace(rtBox.Rtf, "<nu>", "\u957?")             'Greek lowercase nu
@@ -255,6 +262,8 @@ Public Class WelvevioBox
                 mTxt = Replace(mTxt, Chr(146), "'")
                 mTxt = Replace(mTxt, Chr(147), """")
                 mTxt = Replace(mTxt, Chr(148), """")
+                ' Backslashes and braces are RTF syntax, so they are escaped to show as text.
+                mTxt = Replace(Replace(Replace(mTxt, "\", "\\"), "{", "\{"), "}", "\}")
 
                 mRTF += mTxt
                 ' RTF ignores the carriage return; the \par makes the break.

@@ -39,10 +39,11 @@ Public Class clsListviewSorter
 
         If m_SortOrder = SortOrder.Ascending Then
             ' Both cells must pass the test. A number next to text or an empty cell falls through
-            ' to a text comparison.
+            ' to a text comparison. CDbl reads numbers as IsNumeric does, with the culture's
+            ' separators and currency sign.
             If IsNumeric(string_x) And IsNumeric(string_y) Then
-                Dim dbl_x As Double = Val(string_x)
-                Return dbl_x.CompareTo(Val(string_y))
+                Dim dbl_x As Double = CDbl(string_x)
+                Return dbl_x.CompareTo(CDbl(string_y))
             ElseIf IsDate(string_x) And IsDate(string_y) Then
                 Dim date_x As DateTime = DateTime.Parse(string_x)
                 Return date_x.CompareTo(DateTime.Parse(string_y))
@@ -54,8 +55,8 @@ Public Class clsListviewSorter
             ' mirrors its ascending twin. Any order other than Ascending, including None, sorts
             ' descending.
             If IsNumeric(string_x) And IsNumeric(string_y) Then
-                Dim dbl_x As Double = Val(string_y)
-                Return dbl_x.CompareTo(Val(string_x))
+                Dim dbl_x As Double = CDbl(string_y)
+                Return dbl_x.CompareTo(CDbl(string_x))
 
             ElseIf IsDate(string_x) And IsDate(string_y) Then
                 Dim date_x As DateTime = DateTime.Parse(string_y)

@@ -176,6 +176,39 @@ Public Class FlashcardsTests
         Assert.Equal(2, Find(Of DataGridView)(cards, "DataGridView1").Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
     End Sub
 
+    ''' <summary>
+    ''' A type inside a longer one, itself inside a third, collected middle first: both longer types
+    ''' end up as the shortest.
+    ''' </summary>
+    <Fact>
+    Public Sub TypesNestedThreeDeepAllTakeTheShortest()
+        mConDS.Questions.FindByQuestionID(12).CardType = "Key Vocabulary"
+        mConDS.Questions.FindByQuestionID(14).CardType = "Key Vocabulary Words"
+        Dim cleanup As New CardCleanup(mConDS, mDbTools)
+        Assert.Equal({"vocabulary", "Vocabulary", "vocabulary"}, {12, 13, 14}.Select(Function(id) mConDS.Questions.FindByQuestionID(id).CardType))
+    End Sub
+
+    ''' <summary>
+    ''' A card of the eleventh outline section takes the first stripe colour again, and a character
+    ''' written as &lt;chr&gt;65&lt;/chr&gt; is drawn as the character; a card without a logo is
+    ''' drawn too.
+    ''' </summary>
+    <Fact>
+    Public Sub CardsOfAnyOutlineSectionAndCharacterTagsAreDrawn()
+        For Each q As ConDataSet.QuestionsRow In mConDS.Questions.Where(Function(r) r.TestID = 2)
+            q.TreeKey = "11/01/"
+            q.Question = "<chr>65</chr> " & q.Question
+        Next
+        Dim cards As Flashcards = Opened(mConDS, mResDS, mDbTools, 7)
+        SelectNode(cards, 0)
+        Begin(cards)
+        Assert.Equal("Front", Faces(cards))
+
+        Using bmp As New Bitmap(300, 200), g As Graphics = Graphics.FromImage(bmp)
+            Call New Flashcard().PrintFront(g, New RectangleF(0, 0, 3, 2), "Matter", "Why does ice float?")
+        End Using
+    End Sub
+
     <Fact>
     Public Sub BeginShowsTheFrontAClickTheBackAndMarksAreSavedAndReorderTheSet()
         Dim cards As Flashcards = Opened(mConDS, mResDS, mDbTools, 7)
@@ -225,6 +258,8 @@ Public Class FlashcardsTests
         SelectNode(other, 0)
         Assert.Equal("Unviewed=4,Viewed=0,Mastered=0", Bars(other))
         Begin(other)
+        ' The window keeps to the student it was made for, whoever the settings name.
+        Settings()("CurrentStudentID") = 7
         Mark(other, "ButtonMastered")
         Assert.Equal("Unviewed=3,Viewed=0,Mastered=1", Bars(other))
 

@@ -52,4 +52,14 @@ Public Class FolderViewTests
         Assert.Throws(Of PathNotFoundException)(Sub() fv.SetPath(Path.Combine(mFolder, "missing"), "*.sdf"))
     End Sub
 
+    ''' <summary>
+    ''' The sorter a column click sets compares numbers by value, thousands separators and all.
+    ''' </summary>
+    <Fact>
+    Public Sub NumbersSortByValue()
+        Dim small As New ListViewItem({"a", "900"}), large As New ListViewItem({"b", "1,200"})
+        Assert.True(New clsListviewSorter(1, SortOrder.Ascending).Compare(small, large) < 0)
+        Assert.True(New clsListviewSorter(1, SortOrder.Descending).Compare(small, large) > 0)
+    End Sub
+
 End Class

@@ -39,11 +39,14 @@ Public Class ProgramTests
                               cells = grid.SelectedCells.Count
                               counted = navigator.CountItem.Text
                               selected = navigator.Items("ToolStripLabelSel").Text
+                              ' The navigator deletes the grid's current row.
+                              navigator.DeleteItem.PerformClick()
                               f.Close()
                           End Sub,
                           Sub() GetType(QuizMain).Assembly.GetType("LorsaVia.Common").GetMethod("ShowTV").Invoke(Nothing, {table}))
         Assert.Equal("of 2", counted)
         Assert.Equal(CStr(cells), selected)
+        Assert.Equal({"one"}, table.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Name"))))
     End Sub
 
 End Class

@@ -25,8 +25,48 @@ Public Class QuestionFormTests
 
     <Fact>
     Public Sub MultipleChoiceShowsTheQuestionText()
-        Dim form As QuestionForm = Shown(QuestionForm.QuestionType.SimpleMultipleChoice, "Which planet is largest?", "Jupiter", "Mars")
-        Assert.Contains("Which planet is largest?", CType(form.Controls("welvevioQuestion"), WelvevioBox).RTF)
+        Dim form As QuestionForm = Shown(QuestionForm.QuestionType.SimpleMultipleChoice, "Which planet is <b>largest <i>by</i> far</b>?", "Jupiter", "Mars")
+        ' Italics inside bold.
+        Assert.Contains("Which planet is largest by far?", form.Controls("welvevioQuestion").Controls("rtBox").Text)
+
+        ' A variable choice question of fewer choices shows no buttons of the earlier question.
+        form.ShowQuestion(New Question(8, "2", QuestionForm.QuestionType.VariableMultipleChoice, "<var> is?", "1+1\2", "2+2\4", "", "", "", "", 0, "", 0, "", "", 0, ""),
+                          New Collection, New Result(8, Now, "", 0), Nothing)
+        Assert.Equal({True, True, False, False, False}, Enumerable.Range(0, 5).Select(Function(i) form.Controls("Button" & i).Visible))
+    End Sub
+
+    ''' <summary>
+    ''' A multiple true/false question shows one of its statements, the last of five among them,
+    ''' without its T or F mark.
+    ''' </summary>
+    <Fact>
+    Public Sub MultipleTrueFalseCanShowEachStatement()
+        Dim form As New QuestionForm With {.Width = 690, .Height = 504}
+        Dim ques As New Question(9, "3", QuestionForm.QuestionType.MultipleTrueFalse, "", "TOne", "TTwo", "TThree", "TFour", "FFive", "", 0, "", 0, "", "", 0, "")
+        Dim seen As New HashSet(Of String)
+        For i As Integer = 1 To 100
+            form.ShowQuestion(ques, New Collection, New Result(9, Now, "", 0), Nothing)
+            seen.Add(form.Controls("welvevioQuestion").Controls("rtBox").Text.Trim)
+            If seen.Contains("Five") Then Exit For
+        Next
+        Assert.Contains("Five", seen)
+        Assert.Equal("False", CType(form.Controls("Button0").Tag, MultTag).Correct)
+    End Sub
+
+    ''' <summary>
+    ''' The feedback panel beside the question, squeezed so low that its label rows have no height
+    ''' left, still draws.
+    ''' </summary>
+    <Fact>
+    Public Sub TheFeedbackPanelDrawsWhenSqueezed()
+        Dim feedback As New AnswerForm With {.Size = New Drawing.Size(400, 40)}
+        feedback.SendResponses(False, "Which planet is largest?", "Jupiter", "Mars", "Jupiter is.")
+        Using host As New Form, bmp As New Drawing.Bitmap(400, 40)
+            host.Controls.Add(feedback)
+            host.Show()
+            Assert.Equal(0, feedback.Controls.Find("LabelQuestion", True)(0).Height)
+            feedback.DrawToBitmap(bmp, New Drawing.Rectangle(0, 0, 400, 40))
+        End Using
     End Sub
 
     <Fact>

@@ -93,8 +93,14 @@ Public Class ReviewerTests
         Assert.Equal("2", Tool(review, "ToolStripLabelLevel").Text)
     End Sub
 
+    ''' <summary>
+    ''' Also: the subject's outline goes on into a second year under the same keys, and question 6,
+    ''' reviewed once wrong, is at level 0 beside question 1.
+    ''' </summary>
     <Fact>
     Public Sub TheOrderIsRememberedAndClearMarksPutsTheQuestionsBackToLevel0()
+        MainField(Of ConDataSet)("ConDS").Outlines.AddOutlinesRow(8, 2025, 1, "01/", "Matter")
+        AddResult(mDbTools, mResDS, 8, 6, 0, 2)
         Settings()("ReviewMode") = String.Empty   ' as on a first run
         Dim review As Reviewer = Open()
         Choose(review, "SortByTestToolStripMenuItem")
@@ -102,14 +108,26 @@ Public Class ReviewerTests
 
         review = Open()
         Assert.Equal("Sort by Test", Tool(review, "ToolStripDropDownButtonOrder").Text)
-        Assert.Equal({1, 3, 4}, Listed(review))
+        Assert.Equal({1, 3, 4, 6}, Listed(review))
 
         Dim tree As TreeView = Find(Of TreeView)(review, "TreeViewOutline")
         tree.SelectedNode = tree.Nodes("1")
+        ' In Level order a cleared question takes a later time, so it moves past the other
+        ' question of level 0, which is cleared all the same.
+        Choose(review, "SortByLevelToolStripMenuItem")
+        Threading.Thread.Sleep(1100)
         Assert.Equal({"Clear Records"}, Dialogs.Answering(Sub(f) f.DialogResult = DialogResult.Yes,
                                                            Sub() Tool(review, "ToolStripButtonClearMarks").PerformClick()))
-        Assert.Equal("0=3", Bars(review))
-        Assert.Equal({"1=", "2=", "3=", "4=", "5="}, SavedHistories())
+        Assert.Equal("0=4", Bars(review))
+        Assert.Equal({"1=", "2=", "3=", "4=", "5=", "6="}, SavedHistories())
+    End Sub
+
+    <Fact>
+    Public Sub AReviewMadeForAStudentListsThatStudentsAnswers()
+        Settings()("CurrentStudentID") = 9
+        Dim review As New Reviewer(MainField(Of ConDataSet)("ConDS"), mResDS, mDbTools) With {.StudentID = 8, .MdiParent = MainWindow()}
+        review.Show()
+        Assert.Equal({1, 3, 4}, Listed(review).OrderBy(Function(id) id))
     End Sub
 
     <Fact>

@@ -99,6 +99,7 @@ Public Class SetupTests
         Assert.Equal(16, saved.Questions.Count)
         Assert.Equal(16, saved.TestsAndQuestions.Count)
         Assert.Equal(2, saved.TestSets.Count)
+        Assert.Equal(2, saved.Questions.FindByQuestionID(14).CardTypeID)
 
         Dim tree As TreeView = Find(Of TreeView)(mSetup, "TreeView1")
         Assert.Equal({"Practice Test", "Flashcards"}, tree.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text))

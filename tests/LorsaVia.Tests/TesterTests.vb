@@ -5,7 +5,7 @@ Public Class TesterTests
     Implements IDisposable
 
     Private ReadOnly mDbTools As CETools = StartWithContent()
-    Private ReadOnly mTester As Tester
+    Private mTester As Tester
 
     Public Sub New()
         LoginFormTests.AddStudent(MainField(Of ResDataSet)("ResDS"), 7, "Ann", "Lee", "ann", "pw")
@@ -37,10 +37,12 @@ Public Class TesterTests
         Assert.Equal({"2024 Sample Set"}, tree.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text))
         ' Another student's answer to the test is neither shown nor counted.
         AddResult(mDbTools, MainField(Of ResDataSet)("ResDS"), 9, 3, 1)
+        MainField(Of ConDataSet)("ConDS").Questions.FindByQuestionID(1).Source = "Chemistry, p. 4"
         Dim form As QuestionForm = Begun()
         Dim row As DataGridViewRow = Find(Of DataGridView)(mTester, "DataGridViewTests").Rows(0)
         Assert.Equal("Test 1 One question of each type", row.Cells("Test").Value)
         Assert.Equal(1, form.QuesItem.QuestionID)
+        Assert.Equal("Chemistry, p. 4", form.QuesItem.Reference)
 
         ' The user clicks the button of the right choice, then types a wrong fill-in answer.
         form.Controls.OfType(Of Button).Single(Function(b) b.Visible AndAlso CType(b.Tag, MultTag).Answer = "Oxygen").PerformClick()
@@ -71,6 +73,43 @@ Public Class TesterTests
         ' The passage itself (TypeID 23) is no critical reading question, and the window hides.
         Tool("BindingNavigatorMovePreviousItem").PerformClick()
         Assert.False(excerpt.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub ATesterMadeForAStudentScoresThatStudentsAnswers()
+        Settings()("CurrentStudentID") = 9
+        mTester = New Tester(MainField(Of ConDataSet)("ConDS"), MainField(Of ResDataSet)("ResDS"), 7) With {.MdiParent = MainWindow()}
+        mTester.Show()
+        Begun().Controls.OfType(Of Button).Single(Function(b) b.Visible AndAlso CType(b.Tag, MultTag).Answer = "Ice").PerformClick()
+        Assert.Equal("0/1  0 %", Tool("ToolStripLabelTargetScore").Text)
+        Assert.Equal({"1 7 0"}, MainField(Of ResDataSet)("ResDS").TestResults.Where(Function(r) Not r.IsAnsweredNull) _
+            .Select(Function(r) r.QuestionID & " " & r.StudentID & " " & r.Correct))
+    End Sub
+
+    ''' <summary>
+    ''' Choosing the set again lists its tests anew; Begin then shows the test chosen in the grid,
+    ''' here the one begun before, not the set's last test.
+    ''' </summary>
+    <Fact>
+    Public Sub BeginAfterTheSetIsChosenAgainShowsTheChosenTest()
+        Dim conDS As ConDataSet = MainField(Of ConDataSet)("ConDS")
+        conDS.Tests.AddTestsRow(3, 1, "Test 2", "One more")
+        Dim more As ConDataSet.QuestionsRow = conDS.Questions.NewQuestionsRow
+        more.ItemArray = conDS.Questions.FindByQuestionID(2).ItemArray
+        more.QuestionID = 16
+        more.TestID = 3
+        conDS.Questions.AddQuestionsRow(more)
+        Dim form As QuestionForm = Begun()
+        Assert.Equal(1, form.QuesItem.QuestionID)
+
+        Dim tree As TreeView = Find(Of TreeView)(mTester, "TreeView1")
+        tree.SelectedNode = tree.Nodes(0)
+        tree.SelectedNode = tree.Nodes(0).Nodes(0)
+        Dim grid As DataGridView = Find(Of DataGridView)(mTester, "DataGridViewTests")
+        Assert.Equal(2, grid.Rows.Count)
+        grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("Test").Value).StartsWith("Test 1")).Cells("Test")
+        Tool("ToolStripButtonStart").PerformClick()
+        Assert.Equal(1, form.QuesItem.QuestionID)
     End Sub
 
 End Class
