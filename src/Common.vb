@@ -64,7 +64,7 @@ Module Common
         ' Nothing gives an empty string.
         If S IsNot Nothing Then
             ' The <chr>###</chr> form is read as <chr###>.
-            Dim remainingText As String = Replace(Replace(S, "<chr>", "<chr"), "</chr>", ">")
+            Dim remainingText As String = S.Replace("<chr>", "<chr").Replace("</chr>", ">")
             Dim MyRegex As New System.Text.RegularExpressions.Regex("<[^<]*>")
             Dim m1 As System.Text.RegularExpressions.Match = MyRegex.Match(remainingText)
             While (m1.Success())

@@ -117,9 +117,9 @@ Public Class WelvevioBox
                 Case "<i>", "<b>", "<u>"
                     ' A span can hold several fonts, such as italics inside bold, so the style is
                     ' added a character at a time.
-                    Dim spanStart As Integer = rtBox.SelectionStart
-                    For c As Integer = spanStart To spanStart + rtBox.SelectionLength - 1
-                        rtBox.Select(c, 1)
+                    Dim SpanStart As Integer = rtBox.SelectionStart
+                    For CharPos As Integer = SpanStart To SpanStart + rtBox.SelectionLength - 1
+                        rtBox.Select(CharPos, 1)
                         fstyle = rtBox.SelectionFont.Style Or NewStyle
                         rtBox.SelectionFont = New Font(fname, fsize, fstyle)
                     Next
@@ -157,8 +157,8 @@ Public Class WelvevioBox
     ''' </summary>
     Public Sub NewText(ByVal Value As String)                                       'Put new, unformatted text in control
 
-        ' First convert characters into unicode characters, reading <chr>945</chr> as <chr945>
-        Value = Replace(Replace(Value, "<chr>", "<chr"), "</chr>", ">")
+        ' First convert characters into unicode characters; NoChr also reads <chr>945</chr>
+        Value = NoChr(Value)
         While InStr(Value, "<chr") <> 0
             Dim chrini As Integer = InStr(Value, "<chr")                              ' Point to start of replacement string 
             Dim chrendb As Integer = InStr(chrini, Value, ">")                        '... and to its terminating ">"
