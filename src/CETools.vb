@@ -228,7 +228,7 @@ Public Class CETools
         ' The excerpt passages that Tester and Reviewer show beside critical reading questions,
         ' read only, so through the adapter without a command builder.
         conDS.Excerpts.Clear()
-        ExcerptsDA = GetReadResDataAdap(mContentConnStr, "SELECT QuestionID, Question, Answer1, Answer2, Answer3, Answer4, Answer5, AnswerGuide, TestID, TypeID FROM Questions WHERE TypeID = @TypeID")
+        ExcerptsDA = GetReadCEDataAdap(mContentConnStr, "SELECT QuestionID, Question, Answer1, Answer2, Answer3, Answer4, Answer5, AnswerGuide, TestID, TypeID FROM Questions WHERE TypeID = @TypeID")
         ExcerptsDA.SelectCommand.Parameters.AddWithValue("@TypeID", QuestionForm.QuestionType.LitExcerpt)
         ExcerptsDA.Fill(conDS.Excerpts)
     End Sub
@@ -364,13 +364,13 @@ Public Class CETools
     End Function
     Public Function GetReadResDataAdap(ByVal CmdText As String) As SqlCeDataAdapter
 
-        Return GetReadResDataAdap(mResultsConnStr, CmdText)
+        Return GetReadCEDataAdap(mResultsConnStr, CmdText)
     End Function
 
     ''' <summary>
     ''' No command builder here, so this suits joins or keyless selects used only for reading.
     ''' </summary>
-    Public Function GetReadResDataAdap(ByVal ConnStr As String, ByVal CmdText As String) As SqlCeDataAdapter
+    Public Function GetReadCEDataAdap(ByVal ConnStr As String, ByVal CmdText As String) As SqlCeDataAdapter
 
         Dim sqlCmd As New SqlCeCommand(CmdText)
         sqlCmd.Connection = New SqlCeConnection(ConnStr)

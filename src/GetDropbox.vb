@@ -58,7 +58,6 @@ Public Class GetDropbox
                 FolderB.Description = "Please browse to the folder containing the XML Results."
                 Dim Result As System.Windows.Forms.DialogResult = FolderB.ShowDialog
                 If Result = System.Windows.Forms.DialogResult.OK Then
-                    Dim FF As String = FolderB.SelectedPath.Substring(1 + FolderB.SelectedPath.LastIndexOf("\"))
                     My.Settings.Save()
                     Return FolderB.SelectedPath
                 Else

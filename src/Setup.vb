@@ -16,7 +16,7 @@ Public Class Setup
         conDS = contentDS
         dbTools = dataTools
 
-        Dim ConnStr As String
+        Dim ContentPath As String
 
         ListViewTests.Columns.Clear()
         With ListViewTests.Columns
@@ -29,12 +29,12 @@ Public Class Setup
 
         ' When the saved content path does not point to an existing file, dbTools.Init is called
         ' before the labels and folder view are read from dbTools.
-        ConnStr = dbTools.PathFromString(My.Settings.ContentConnStr)
-        If Not My.Computer.FileSystem.FileExists(ConnStr) Then
+        ContentPath = dbTools.PathFromString(My.Settings.ContentConnStr)
+        If Not My.Computer.FileSystem.FileExists(ContentPath) Then
             dbTools.Init()
         End If
 
-        FolderViewConn.SetPath(ConnStr, "*.sdf")
+        FolderViewConn.SetPath(ContentPath, "*.sdf")
 
         LabelContents.Text = dbTools.PathFromString(dbTools.ContentConnStr)
         LabelResults.Text = dbTools.PathFromString(dbTools.ResultsConnStr)
@@ -718,7 +718,7 @@ Public Class Setup
             Return String.Empty
         Else
             Dim fi As System.IO.FileInfo = My.Computer.FileSystem.GetFileInfo(FileName)
-            Return CType(fi.Name, String)
+            Return fi.Name
         End If
 
     End Function

@@ -42,11 +42,9 @@ Public Class clsListviewSorter
             ' to a text comparison. CDbl reads numbers as IsNumeric does, with the culture's
             ' separators and currency sign.
             If IsNumeric(string_x) And IsNumeric(string_y) Then
-                Dim dbl_x As Double = CDbl(string_x)
-                Return dbl_x.CompareTo(CDbl(string_y))
+                Return CDbl(string_x).CompareTo(CDbl(string_y))
             ElseIf IsDate(string_x) And IsDate(string_y) Then
-                Dim date_x As DateTime = DateTime.Parse(string_x)
-                Return date_x.CompareTo(DateTime.Parse(string_y))
+                Return DateTime.Parse(string_x).CompareTo(DateTime.Parse(string_y))
             Else
                 Return String.Compare(string_x, string_y)
             End If
@@ -55,12 +53,10 @@ Public Class clsListviewSorter
             ' mirrors its ascending twin. Any order other than Ascending, including None, sorts
             ' descending.
             If IsNumeric(string_x) And IsNumeric(string_y) Then
-                Dim dbl_x As Double = CDbl(string_y)
-                Return dbl_x.CompareTo(CDbl(string_x))
+                Return CDbl(string_y).CompareTo(CDbl(string_x))
 
             ElseIf IsDate(string_x) And IsDate(string_y) Then
-                Dim date_x As DateTime = DateTime.Parse(string_y)
-                Return date_x.CompareTo(DateTime.Parse(string_x))
+                Return DateTime.Parse(string_y).CompareTo(DateTime.Parse(string_x))
             Else
                 Return String.Compare(string_y, string_x)
             End If
