@@ -22,7 +22,7 @@ Public Class QuestionForm
     Public Event AnswerSubmitted(ByVal QuestionID As Integer, ByVal IsCorrect As Boolean, ByVal Answer As String, ByVal Correct As String, ByVal StartLocation As Integer)
 
     ''' <summary>
-    ''' Build compares TypeID against these numbers directly.
+    ''' The question types, by TypeID, that Build lays out.
     ''' </summary>
     Public Enum QuestionType
         SimpleMultipleChoice = 1
@@ -265,7 +265,7 @@ Public Class QuestionForm
         End If
 
         Select Case mQuesItem.TypeID
-            Case 1, 19 'this code is exactly the same for both types
+            Case QuestionType.SimpleMultipleChoice, QuestionType.CriticalReading 'this code is exactly the same for both types
                 'The difference will be in format of the answer choices
                 'If there is a literary excerpt then set up line references before
                 'anything else.
@@ -452,7 +452,7 @@ Public Class QuestionForm
 
                 'Make sure the fill in text box is not visible:
                 Me.Controls("TextBox1").Visible = False
-            Case 2
+            Case QuestionType.FillIn
                 Dim bxWelvevio As WelvevioBox = Me.Controls("welvevioQuestion")
                 With bxWelvevio
                     .Font = fntAnswer
@@ -492,7 +492,7 @@ Public Class QuestionForm
                 Next
 
 
-            Case 3
+            Case QuestionType.SimpleTrueFalse
                 'Set up the first button depending on whether the answer is true
                 'or false
                 Dim BX As WelvevioBox = Me.Controls("welvevioQuestion")
@@ -557,7 +557,7 @@ Public Class QuestionForm
                 Me.Controls("welvevioExcerptBox").Visible = False
                 Me.Controls("TextBox1").Visible = False
 
-            Case 4
+            Case QuestionType.NumericShort
                 'Set the welvevio question text
                 Dim bxWelvevio As WelvevioBox = Me.Controls("welvevioQuestion")
                 With bxWelvevio
@@ -592,7 +592,7 @@ Public Class QuestionForm
                     Me.Controls("Answer" & k).Visible = False
                 Next
 
-            Case 5
+            Case QuestionType.Formula
                 Dim r As New Random
 
                 Dim Choices As Collection
@@ -640,9 +640,6 @@ Public Class QuestionForm
 
                 'Set the default answer field
                 Dim txtAnswer As TextBox = Me.Controls("TextBox1")
-                Dim arrSpelling As String() = {mQuesItem.Answer1, mQuesItem.Answer2, _
-                                               mQuesItem.Answer3, mQuesItem.Answer4, _
-                                               mQuesItem.Answer5}
                 With txtAnswer
                     .Font = fntAnswer
                     .Left = 0.5 * AvailWidth
@@ -663,7 +660,7 @@ Public Class QuestionForm
                 Next
                 Exit Select
 
-            Case 6
+            Case QuestionType.MultipleTrueFalse
                 Dim r As New Random
 
                 Dim Choices As New Collection
@@ -747,7 +744,7 @@ Public Class QuestionForm
                 Me.Controls("welvevioExcerptBox").Visible = False
                 Me.Controls("TextBox1").Visible = False
 
-            Case 7
+            Case QuestionType.VariableMultipleChoice
                 Dim Choices As Collection
                 Choices = New Collection
                 Choices.Add(mQuesItem.Answer1)
@@ -841,7 +838,7 @@ Public Class QuestionForm
                 Me.Controls("welvevioExcerptBox").Visible = False
                 Me.Controls("TextBox1").Visible = False
 
-            Case 8
+            Case QuestionType.VariableFillIn
                 Dim Choices As New Collection
                 Choices.Add(mQuesItem.Answer1)
                 Choices.Add(mQuesItem.Answer2)
@@ -884,9 +881,6 @@ Public Class QuestionForm
                 End With
 
                 Dim txtAnswer As TextBox = Me.Controls("TextBox1")
-                Dim arrSpelling As String() = {mQuesItem.Answer1, mQuesItem.Answer2, _
-                                               mQuesItem.Answer3, mQuesItem.Answer4, _
-                                               mQuesItem.Answer5}
                 With txtAnswer
                     .Font = fntAnswer
                     .Left = 0.5 * AvailWidth
@@ -906,7 +900,7 @@ Public Class QuestionForm
 
                 Me.Controls("welvevioExcerptBox").Visible = False
 
-            Case 9
+            Case QuestionType.VariableNumeric
                 Dim Choices As New Collection
                 Choices.Add(mQuesItem.Answer1)
                 Choices.Add(mQuesItem.Answer2)
@@ -949,9 +943,6 @@ Public Class QuestionForm
                 End With
 
                 Dim txtAnswer As TextBox = Me.Controls("TextBox1")
-                Dim arrSpelling As String() = {mQuesItem.Answer1, mQuesItem.Answer2, _
-                                               mQuesItem.Answer3, mQuesItem.Answer4, _
-                                               mQuesItem.Answer5}
                 With txtAnswer
                     .Font = fntAnswer
                     .Left = 0.5 * AvailWidth
@@ -973,7 +964,7 @@ Public Class QuestionForm
 
             ' Type 23, and any type not listed, sets up only the picture and the history panel.
             ' Other controls keep the state left by the previous build.
-            Case 23
+            Case QuestionType.LitExcerpt
 
         End Select
     End Sub
@@ -1177,7 +1168,7 @@ Public Class QuestionForm
         tvOutline.BeginUpdate()
         ClearTree(tvOutline)
         'Set up the outline
-        If mQuesItem.Key1.Length = 0 And mQuesItem.TypeID = 19 Then
+        If mQuesItem.Key1.Length = 0 And mQuesItem.TypeID = QuestionType.CriticalReading Then
             mQuesItem.Key1 = "01/"
         End If
         If mQuesItem.Key1.Length > 0 Then
@@ -1207,11 +1198,8 @@ Public Class QuestionForm
                 Tn = tvOutline.Nodes.Add(mSubject.SubjectLong)
                 Tn.ForeColor = Colorarr(0)
                 Tn.NodeFont = New Font("Arial", 9, FontStyle.Bold)
-                Dim sCurrentString As String
                 For i = 0 To check
-                    sCurrentString = NewOutline(i)
-
-                    Tn = Tn.Nodes.Add(OutlineHeadings(i, OutlineArr(i)) & ". " & sCurrentString)
+                    Tn = Tn.Nodes.Add(OutlineHeadings(i, OutlineArr(i)) & ". " & NewOutline(i))
                     Tn.ToolTipText = Tn.Text
                     ' Colorarr has seven colours and the subject uses the first, so Key1 may have
                     ' at most six levels.

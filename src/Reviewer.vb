@@ -344,7 +344,7 @@ Public Class Reviewer
 
             ' For TypeID 19, the first excerpt row of the same test is shown in the separate
             ' excerpt window. For other questions that window is hidden.
-            If QRow.TypeID = 19 Then
+            If QRow.TypeID = QuestionForm.QuestionType.CriticalReading Then
                 Dim row As ConDataSet.ExcerptsRow = GetExcerpt(QRow.TestID)
                 If row IsNot Nothing Then
                     mExcerpt.SetExcerpt(row)

@@ -348,7 +348,7 @@ Public Class Tester
 
             ' Only TypeID 19 opens the excerpt window, and only if the test has an excerpt row.
             ' Every other type hides it.
-            If qRow.TypeID = 19 Then
+            If qRow.TypeID = QuestionForm.QuestionType.CriticalReading Then
                 Dim eRow As ConDataSet.ExcerptsRow = GetExcerpt(qRow.TestID)
                 If eRow IsNot Nothing Then
                     mExcerpt.SetExcerpt(eRow)
