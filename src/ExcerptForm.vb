@@ -57,7 +57,7 @@ Public Class ExcerptForm
             WelvevioBox1.Font = New Font("Times New Roman", Math.Max(1, CInt(0.9 * demisize)), System.Drawing.FontStyle.Regular)
             LabelTitle.Font = New Font("Arial", Math.Max(1, CInt(demisize)), System.Drawing.FontStyle.Bold)
 
-            Dim mTitleline As String = String.Empty
+            Dim TitleLine As String = String.Empty
             Dim extitle As String = String.Empty
             If Not LitEx.ExcerptTitle Is Nothing Then
                 extitle = LitEx.ExcerptTitle
@@ -67,16 +67,16 @@ Public Class ExcerptForm
                 exAuthor = LitEx.AuthorLine
             End If
             If extitle.Length > 0 Then
-                mTitleline += LitEx.ExcerptTitle
+                TitleLine += LitEx.ExcerptTitle
             End If
             ' The separator appears only when both the title and the author are present.
             If extitle.Length > 0 And exAuthor.Length > 0 Then
-                mTitleline += " - "
+                TitleLine += " - "
             End If
             If exAuthor.Length > 0 Then
-                mTitleline += exAuthor
+                TitleLine += exAuthor
             End If
-            LabelTitle.Text = mTitleline
+            LabelTitle.Text = TitleLine
 
         End If
     End Sub

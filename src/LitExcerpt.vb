@@ -11,7 +11,7 @@ Public Class LitExcerpt
     Private mDocument As String
     Private mExcerptTitle As String
 
-    Private mWordsByLine As New Collection
+    Private mLineByWord As New Collection
 
     ''' <summary>
     ''' Stores the fields as given and leaves the word map empty, so LineRefs returns its input
@@ -47,7 +47,6 @@ Public Class LitExcerpt
         Dim excerptline As String
         Dim trimchar As String
         Dim bracketchar As String
-        Dim trimmed As String
         Dim paras As New Collection
         Dim para As String
         Dim ParaLines As String()
@@ -57,7 +56,7 @@ Public Class LitExcerpt
         Dim Lines As String
         Dim Words As String()
         Dim Word As String
-        Dim LineNo As Integer
+        Dim WordNo As Integer
 
         If Ques.Length > 0 Then paras.Add(Ques)
         If Ans1.Length > 0 Then paras.Add(Ans1)
@@ -93,22 +92,21 @@ Public Class LitExcerpt
                     bracketchar = "]"
                     Lines = Lines.Trim(bracketchar.ToCharArray)
                     Lines = Replace(Lines, "cr:", "")
-                    trimmed = Lines.Trim(bracketchar.ToCharArray)
                     Lines = Replace(Lines, "<br>", vbLf)
                     Lines = Replace(Lines, "<br />", vbLf)
                     Lines = Trim(Lines)
 
                     ' The map is cleared because Collection.Add raises an error on a duplicate
                     ' key. A second body restarts word numbering at 1.
-                    While mWordsByLine.Count > 0
-                        mWordsByLine.Remove(1)
+                    While mLineByWord.Count > 0
+                        mLineByWord.Remove(1)
                     End While
                     paralineprefix = String.Empty
                     paracount = 1
                     ParaLines = Split(Lines, vbLf)
                     excerptline = String.Empty
                     para = String.Empty
-                    LineNo = 0
+                    WordNo = 0
 
                     ' Each source line starts a new row, and rows wrap at about 90 characters. The
                     ' number cell is filled only on every fifth row (5, 10, 15).
@@ -137,13 +135,13 @@ Public Class LitExcerpt
                             End If
                             excerptline = excerptline & Word & " "
                             para = para & Word & " "
-                            ' LineNo counts words across the whole excerpt, not lines. Empty
+                            ' WordNo counts words across the whole excerpt. Empty
                             ' tokens from doubled spaces count too.
-                            LineNo = LineNo + 1
+                            WordNo = WordNo + 1
                             ' The key is the word number as a string and the value is the row the
                             ' word lands on. For example, word 40 on row 3 is stored as "40" with
                             ' value 3.
-                            mWordsByLine.Add(paracount, LineNo)
+                            mLineByWord.Add(paracount, WordNo)
                         Next
                         excerptline = excerptline & "</td></tr>" & vbCr
                         paracount = paracount + 1
@@ -160,8 +158,8 @@ Public Class LitExcerpt
     ''' using the map built by Init. Each pass handles the first remaining tag until none are left.
     ''' </summary>
     Function LineRefs(S As String) As String
-        Dim Line As Integer
-        Dim Lines() As String
+        Dim WordNo As Integer
+        Dim WordNos() As String
 
         Dim Start As String
         Dim Final As String
@@ -172,7 +170,7 @@ Public Class LitExcerpt
         Dim l1 As Integer
         Dim l2 As Integer
         Dim ln1 As Integer
-        If mWordsByLine.Count > 1 Then
+        If mLineByWord.Count > 1 Then
             While InStr(S, "<words")
                 POS = InStr(S, "<words")
                 POS2 = InStr(POS + 1, S, ">")
@@ -182,27 +180,27 @@ Public Class LitExcerpt
                 temp = Replace(temp, "<words", "")
                 temp = Replace(temp, ">", "")
                 temp = Replace(temp, " ", "")
-                Lines = Split(temp, "-")
+                WordNos = Split(temp, "-")
                 newS = ""
                 ' A tag with more than one dash matches neither branch and is replaced by nothing.
-                If UBound(Lines) = 0 Then
-                    Line = Lines(0)
+                If UBound(WordNos) = 0 Then
+                    WordNo = WordNos(0)
                     ' The string key forces a lookup by key. A word number with no entry makes
                     ' Item raise an error.
-                    ln1 = mWordsByLine.Item(CStr(Line))
+                    ln1 = mLineByWord.Item(CStr(WordNo))
                     newS = "line " & ln1
                 End If
-                If UBound(Lines) = 1 Then
-                    l1 = Lines(0)
+                If UBound(WordNos) = 1 Then
+                    l1 = WordNos(0)
                     ' Numbers past the last word are clamped to it. Numbers below 1 have no entry.
-                    If l1 > mWordsByLine.Count Then l1 = mWordsByLine.Count
-                    l2 = Lines(1)
-                    If l2 > mWordsByLine.Count Then l2 = mWordsByLine.Count
-                    If l1 <= mWordsByLine.Count And l2 <= mWordsByLine.Count Then
-                        If mWordsByLine.Item(CStr(l1)) < mWordsByLine.Item(CStr(l2)) Then
-                            newS = "lines " & mWordsByLine.Item(CStr(l1)) & "-" & mWordsByLine.Item(CStr(l2))
+                    If l1 > mLineByWord.Count Then l1 = mLineByWord.Count
+                    l2 = WordNos(1)
+                    If l2 > mLineByWord.Count Then l2 = mLineByWord.Count
+                    If l1 <= mLineByWord.Count And l2 <= mLineByWord.Count Then
+                        If mLineByWord.Item(CStr(l1)) < mLineByWord.Item(CStr(l2)) Then
+                            newS = "lines " & mLineByWord.Item(CStr(l1)) & "-" & mLineByWord.Item(CStr(l2))
                         Else
-                            newS = "line " & mWordsByLine.Item(CStr(l1))
+                            newS = "line " & mLineByWord.Item(CStr(l1))
                         End If
                     End If
                 End If

@@ -89,7 +89,7 @@ Public Class SpellScore
 #Region "private functions"
 #Region "Spell check"
     Private Function Correct(ByVal Att As String, ByVal Tar As String, ByVal Level As SpellingLevels) As Boolean
-        Dim dblhit, dblmax As Integer
+        Dim inthit, intmax As Integer
         Dim dblmin As Double = 1.0
         ' A Nothing attempt or target throws here.
         Att = Att.ToLower : Tar = Tar.ToLower
@@ -107,35 +107,35 @@ Public Class SpellScore
         If Len(Tar) = 1 Then
             ' Comparing the strings gives a Boolean, which converts to -1 for True and 0 for
             ' False, so with a max of -1 the result is 1 for a match and 0 otherwise.
-            dblhit = (Tar = Att)  ' Special case for a single character
-            dblmax = -1
+            inthit = (Tar = Att)  ' Special case for a single character
+            intmax = -1
         Else
             ' An empty string scores 0 over 1, giving a result of 0.
             If Len(Att) = 0 Or Len(Tar) = 0 Then
-                dblhit = 0
-                dblmax = 1
+                inthit = 0
+                intmax = 1
             Else
                 ' The max is each string scored against itself. Identical strings score hit equal
                 ' to max, giving 1.0.
-                dblmax = Anyhit(Tar, Tar)
-                dblmax += Anyhit(Att, Att)
-                dblmax += Exacthit(Att, Att)
-                dblmax += Exacthit(Tar, Tar)
+                intmax = Anyhit(Tar, Tar)
+                intmax += Anyhit(Att, Att)
+                intmax += Exacthit(Att, Att)
+                intmax += Exacthit(Tar, Tar)
                 ' This is the three one-point bonuses below for first letter, last letter and
                 ' length.
-                dblmax += 3
-                dblhit = Anyhit(Tar, Att)
-                dblhit += Exacthit(Tar, Att)
-                dblhit += Exacthit(Att, Tar)
-                dblhit += Anyhit(Att, Tar)
-                If Left(Tar, 1) = Left(Att, 1) Then dblhit += 1
-                If Right(Tar, 1) = Right(Att, 1) Then dblhit += 1
-                If Len(Tar) = Len(Att) Then dblhit += 1
+                intmax += 3
+                inthit = Anyhit(Tar, Att)
+                inthit += Exacthit(Tar, Att)
+                inthit += Exacthit(Att, Tar)
+                inthit += Anyhit(Att, Tar)
+                If Left(Tar, 1) = Left(Att, 1) Then inthit += 1
+                If Right(Tar, 1) = Right(Att, 1) Then inthit += 1
+                If Len(Tar) = Len(Att) Then inthit += 1
             End If
         End If
 
         ' This truncates to two decimals rather than rounding, so 0.678 gives 0.67.
-        mvarResult = Int(100 * (dblhit / dblmax)) / 100
+        mvarResult = Int(100 * (inthit / intmax)) / 100
         Return (mvarResult >= dblmin)
     End Function
     ''' <summary>

@@ -181,13 +181,13 @@ Public Class WelvevioBox
         rtHidden.Rtf = Replace(rtHidden.Rtf, "\par\par", "\par  ")
 
         ' This gives the zero-based index of the last line, one less than the line count.
-        Dim jtext As Integer = rtHidden.GetLineFromCharIndex(rtHidden.Text.Length)  'Find number of lines in new text
+        Dim nLastLine As Integer = rtHidden.GetLineFromCharIndex(rtHidden.Text.Length)  'Find number of lines in new text
         ' Line height is taken as font size plus 3. Example: 490 / (8.25 + 3) rounds to 44 lines.
         Dim nLinesMax As Integer = CInt(rtBox.ClientRectangle.Height / (Me.Font.Size + 3))    'Find maximum number of lines that can fit in control
         Dim htext As String = String.Empty                                          'Create string of blank lines to pad new text
         ' Half the spare lines go on top to centre the text. Example: with 44 lines and 10 used,
         ' (44 - 10 - 2) \ 2 = 16 blank lines. Text taller than the box gets none.
-        For i As Integer = 1 To ((nLinesMax - jtext - 2) \ 2)             'Compute number of blank lines to pad new text at top and bottom
+        For i As Integer = 1 To ((nLinesMax - nLastLine - 2) \ 2)             'Compute number of blank lines to pad new text at top and bottom
             htext += vbCrLf
         Next
 
@@ -222,12 +222,12 @@ Public Class WelvevioBox
     ''' Builds the RTF by hand. Each row gives its line number and a tab, an extra tab at paragraph
     ''' starts, then the row text.
     ''' </summary>
-    Public Sub NewExcerpt(ByVal mExcerpt As LitExcerpt)
+    Public Sub NewExcerpt(ByVal LitEx As LitExcerpt)
 
         ' The default tab stop is in twips, 30 per point of font size. A 12-point font gives 360
         ' twips, a quarter inch.
-        Dim deftabstr As Integer = rtBox.Font.Size * 30
-        Dim mRTF As String = "{\rtf1 \deftab" + deftabstr.ToString() + " "
+        Dim deftabtwips As Integer = rtBox.Font.Size * 30
+        Dim mRTF As String = "{\rtf1 \deftab" + deftabtwips.ToString() + " "
 
         Try
 
@@ -237,7 +237,7 @@ Public Class WelvevioBox
             LitDoc.XmlResolver = Nothing
             ' The excerpt is a series of rows without a single root, so it is wrapped in an
             ' excerpt element.
-            LitDoc.LoadXml("<?xml version=""1.0"" encoding=""UTF-8""?><excerpt>" + mExcerpt.Excerpt + "</excerpt>")
+            LitDoc.LoadXml("<?xml version=""1.0"" encoding=""UTF-8""?><excerpt>" + LitEx.Excerpt + "</excerpt>")
             ' Only tr elements directly under the root are read. Rows inside any other element are
             ' skipped.
             Dim LitNodes As XmlNodeList = LitDoc.SelectNodes("/excerpt/tr")
