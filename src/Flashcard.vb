@@ -245,7 +245,7 @@ Public Class Flashcard
         ' image's aspect ratio (0 without a logo); for a 2 inch card and ratio 0.15 the height is
         ' CInt(21.6) = 22 points.
         Dim LogoRect As New RectangleF(72 * (CardLoc.Left + CardLoc.Width * (1 - mBleedToWidthRatio - mGutterToWidthRatio)) - LogoWidth, 72 * (CardLoc.Top + CardLoc.Height - CardLoc.Width * (mBleedToWidthRatio + mGutterToWidthRatio)) - LogoHeight, LogoWidth, LogoHeight)
-        If Not mLogo Is Nothing AndAlso TypeOf (mLogo) Is Image Then g.DrawImage(mLogo, LogoRect)
+        If Not mLogo Is Nothing Then g.DrawImage(mLogo, LogoRect)
         ' Setting through the property keeps the default image for later cards and raises
         ' CardRedrawNeeded.
         If SubjectImage Is Nothing Then SubjectImage = My.Resources.DefaultSubject
@@ -256,8 +256,8 @@ Public Class Flashcard
         W = D * SubjectImage.Width / SubjectImage.Height
         ' The subject image sits top-right; the prompt area below starts at its bottom edge and
         ' ends at the logo's top edge.
-        Dim DiffRect As New RectangleF(72 * (CardLoc.Left + CardLoc.Width * (1 - mBleedToWidthRatio - mGutterToWidthRatio)) - W, 72 * (CardLoc.Top + CardLoc.Width * (mBleedToWidthRatio + mGutterToWidthRatio)), W, D)
-        g.DrawImage(SubjectImage, DiffRect)
+        Dim SubjectRect As New RectangleF(72 * (CardLoc.Left + CardLoc.Width * (1 - mBleedToWidthRatio - mGutterToWidthRatio)) - W, 72 * (CardLoc.Top + CardLoc.Width * (mBleedToWidthRatio + mGutterToWidthRatio)), W, D)
+        g.DrawImage(SubjectImage, SubjectRect)
 
         ' Print StripeFont
 
@@ -279,7 +279,7 @@ Public Class Flashcard
         ' The rotation was undone by GSet above; the prompt's left edge clears the stripe and
         ' three bleed widths.
         Dim LM As Integer = (CardLoc.Left + (mGutterToWidthRatio + 3 * mBleedToWidthRatio + mStripeToWidthRatio) * CardLoc.Width) * 72
-        Dim BL As New RectangleF(LM, DiffRect.Bottom, (CardLoc.Width - (4 * mBleedToWidthRatio + 2 * mGutterToWidthRatio + mStripeToWidthRatio) * CardLoc.Width) * 72, LogoRect.Top - DiffRect.Bottom)
+        Dim BL As New RectangleF(LM, SubjectRect.Bottom, (CardLoc.Width - (4 * mBleedToWidthRatio + 2 * mGutterToWidthRatio + mStripeToWidthRatio) * CardLoc.Width) * 72, LogoRect.Top - SubjectRect.Bottom)
         PutText(g, BodyFont, prompt, HorizontalAlignment.Center, VerticalAlignment.Middle, BL)
         GSet(g)
 
@@ -333,10 +333,10 @@ Public Class Flashcard
         ' Heights are measured first so prompt and source can be centred together; each gets 4
         ' points of padding.
         Dim ptHeight As Single = 4 + GetHeight(g, BodyFont, prompt, BL)
-        Dim Hfrom As Single = 4 + GetHeight(g, SourceFont, source, BL)
+        Dim SourceHeight As Single = 4 + GetHeight(g, SourceFont, source, BL)
         ' Worked example: BL height 120, prompt 40 and source 20 give PT = top + 0.5 * (120 - 70)
         ' = top + 25 and SL = top + 45, 5 points below the prompt.
-        Dim PT As Single = BL.Top + 0.5 * (BL.Height - (ptHeight + Hfrom + 10)) ' Place Prompt and Source Text Vertically 
+        Dim PT As Single = BL.Top + 0.5 * (BL.Height - (ptHeight + SourceHeight + 10)) ' Place Prompt and Source Text Vertically 
         Dim SL As Single = PT + ptHeight + 5
         ' Print StripeFont
         GSet(g)
@@ -356,10 +356,10 @@ Public Class Flashcard
         ' Print Difficulty
         '*********************************************
         GSet(g)
-        Dim DWidth As SizeF = g.MeasureString(Difficulty, DFont)
+        Dim DSize As SizeF = g.MeasureString(Difficulty, DFont)
         ' Centres the label across the stripe column and rests its bottom on the inner bleed line.
-        Dim DLoc As Integer = 72 * (CardLoc.Left + CardLoc.Width * (1 - mGutterToWidthRatio - (mBleedToWidthRatio + mStripeToWidthRatio) / 2)) - DWidth.Width / 2
-        Dim DTop As Integer = 72 * (CardLoc.Bottom - CardLoc.Width * (mGutterToWidthRatio + mBleedToWidthRatio)) - DWidth.Height
+        Dim DLoc As Integer = 72 * (CardLoc.Left + CardLoc.Width * (1 - mGutterToWidthRatio - (mBleedToWidthRatio + mStripeToWidthRatio) / 2)) - DSize.Width / 2
+        Dim DTop As Integer = 72 * (CardLoc.Bottom - CardLoc.Width * (mGutterToWidthRatio + mBleedToWidthRatio)) - DSize.Height
         g.DrawString(Difficulty, DFont, Brushes.Black, DLoc, DTop)
         GSet(g)
         '********************************************************
@@ -373,7 +373,7 @@ Public Class Flashcard
         g.DrawLine(FrameP, point1, point2)
 
         ' PrintSource
-        Dim SRect As New RectangleF(BL.Left, SL, BL.Width, Hfrom)
+        Dim SRect As New RectangleF(BL.Left, SL, BL.Width, SourceHeight)
         PutText(g, SourceFont, source, HorizontalAlignment.Left, VerticalAlignment.Top, SRect, True)
         '*******************************
         ' PrintCropMarks
@@ -528,7 +528,7 @@ Public Class Flashcard
         Dim Bold As Boolean
         Dim UnderLine As Boolean
         Dim ItalicFlag As Boolean
-        Dim tFont As FontStyle
+        Dim tStyle As FontStyle
         Dim Super As Boolean
         Dim Sub1 As Boolean
         Dim SymbolFlag As Boolean
@@ -669,13 +669,13 @@ Public Class Flashcard
             End If
             If tString.Length > 0 Then
                 If Bold Then
-                    tFont = FontStyle.Bold
+                    tStyle = FontStyle.Bold
                 Else
-                    tFont = FontStyle.Regular
+                    tStyle = FontStyle.Regular
                 End If
-                If UnderLine Then tFont = FontStyle.Underline Or tFont
-                If ItalicFlag Then tFont = FontStyle.Italic Or tFont
-                Dim SChunk As New TextChunk(tString, Chunk.Family, tFont, Super, Sub1, Chunk.TrailingSpace)
+                If UnderLine Then tStyle = FontStyle.Underline Or tStyle
+                If ItalicFlag Then tStyle = FontStyle.Italic Or tStyle
+                Dim SChunk As New TextChunk(tString, Chunk.Family, tStyle, Super, Sub1, Chunk.TrailingSpace)
                 SChunk.Symbol = SymbolFlag
                 SymbolFlag = False
                 SChunk.Size = PFont.Size
@@ -763,8 +763,7 @@ Public Class Flashcard
             bm.Dispose()
         End If
         ' Pixels become points by 72 / dpi; at 96 dpi, 40 pixels give 30 points.
-        Dim Ans As RectangleF = New RectangleF(72 * L / DX, 0, 72 * (R - L + 1) / DX, 72 * (SF1.Height) / DY - 2)
-        Return Ans
+        Return New RectangleF(72 * L / DX, 0, 72 * (R - L + 1) / DX, 72 * (SF1.Height) / DY - 2)
     End Function
     ''' <summary>
     ''' Every drawing step calls this first: it drops any rotation left by the stripe and makes

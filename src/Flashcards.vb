@@ -79,7 +79,7 @@ Public Class Flashcards
         e.Cancel = True
     End Sub
 
-    Private Sub ByTest_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub Flashcards_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         FillTree()
         AttachResultsToQuestions()
         QuestionsBS.Sort = "QuestionID"
@@ -363,13 +363,11 @@ Public Class Flashcards
                 ' "03/" gives 2 (Green). StripeColors holds ten entries, so the colours repeat from
                 ' "11/" on, and "00/" takes the last.
                 StripeNumber = (CType(Replace(CurrentTreeKey, "/", ""), Integer) + 9) Mod 10
-                Dim DROutline As ConDataSet.OutlinesRow = GetOutlineItem(DR.Year, DR.SubjectID, CurrentTreeKey)
+                Dim DROutline As ConDataSet.OutlinesRow = GetOutlineRow(DR.Year, DR.SubjectID, CurrentTreeKey)
                 If Not DROutline Is Nothing Then
                     myText = DROutline.Topic
                 End If
             End If
-
-            Dim myLogo As Image = Nothing
 
             ' Sizes are converted to inches with the device DPI, so every card rectangle below is
             ' in inches.
@@ -382,12 +380,12 @@ Public Class Flashcards
                 ' panel, height = 2 * 8/7 ≈ 2.29 in and top = 2 - 1.14 ≈ 0.86 in.
                 If .Width / .Height < 0.875 Then
                     'Find minimum Height:
-                    Dim HiddenHeight As Double = FullRect.Width * 8 / 7
-                    rectCard = New RectangleF(0, FullRect.Height / 2 - HiddenHeight / 2, FullRect.Width, HiddenHeight)
+                    Dim CardHeight As Double = FullRect.Width * 8 / 7
+                    rectCard = New RectangleF(0, FullRect.Height / 2 - CardHeight / 2, FullRect.Width, CardHeight)
                 Else
                     'Find minimum width
-                    Dim HiddenWidth As Double = FullRect.Height * 7 / 8
-                    rectCard = New RectangleF(FullRect.Width / 2 - HiddenWidth / 2, 0, HiddenWidth, FullRect.Height)
+                    Dim CardWidth As Double = FullRect.Height * 7 / 8
+                    rectCard = New RectangleF(FullRect.Width / 2 - CardWidth / 2, 0, CardWidth, FullRect.Height)
                 End If
             End With
 
@@ -400,7 +398,7 @@ Public Class Flashcards
                 ' The front takes the top half of the card rectangle and the back the bottom half.
                 Dim rectFront As New RectangleF(rectCard.Left, rectCard.Top, rectCard.Width, rectCard.Height / 2)
 
-                .SubjectImage = myLogo
+                .SubjectImage = Nothing
                 .StripeColor = StripeColors(StripeNumber)
                 .PrintFront(e.Graphics, rectFront, myText, DR.Question)
 
@@ -460,7 +458,7 @@ Public Class Flashcards
 
     End Sub
 
-    Private Function GetOutlineItem(ByVal Year As Integer, ByVal SubjectID As Integer, ByVal TreeKey As String) As Object
+    Private Function GetOutlineRow(ByVal Year As Integer, ByVal SubjectID As Integer, ByVal TreeKey As String) As Object
 
         For Each DR As ConDataSet.OutlinesRow In conDS.Outlines.Rows
             If DR.Year = Year And DR.SubjectID = SubjectID And DR.TreeKey = TreeKey Then
