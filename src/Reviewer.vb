@@ -421,9 +421,9 @@ Public Class Reviewer
         For Cnt = 0 To QuestionsBS.Count - 1
             Dim QRow As DataRow = QuestionsBS(Cnt).row
             Dim RRow As ResDataSet.TestResultsRow = GetResultsRow(CInt(QRow("QuestionID")))
-            Dim Histry As Long = 0
-            If RRow IsNot Nothing AndAlso Not RRow.IsReviewHistoryNull Then Histry = RRow.ReviewHistory
-            Dim Lev As Integer = CalcLevel(Histry)
+            Dim History As Long = 0
+            If RRow IsNot Nothing AndAlso Not RRow.IsReviewHistoryNull Then History = RRow.ReviewHistory
+            Dim Lev As Integer = CalcLevel(History)
             Spread(Lev) += 1
         Next
         Hit = False
@@ -548,7 +548,7 @@ Public Class Reviewer
         My.Settings.ReviewMode = Key
     End Sub
 
-    Private Sub AnswerForm1_NextQuestionButton_Clicked(sender As System.Object, e As System.EventArgs) Handles ToolStripButtonNext.Click
+    Private Sub ToolStripButtonNext_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButtonNext.Click
         SetNextQuestion()
     End Sub
 
@@ -671,7 +671,7 @@ Public Class Reviewer
 
     End Sub
 
-    Private Sub ToolStripButtonHelp_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButtonReview.Click
+    Private Sub ToolStripButtonReview_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButtonReview.Click
         If Helper1.Visible Then
             If QuestionsBS.Current IsNot Nothing Then
                 Helper1.Visible = False

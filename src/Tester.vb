@@ -140,7 +140,7 @@ Public Class Tester
 
             strQuestions = CStr(QuestionsBS.List.Count)
 
-            Dim rView As New DataView(CType(resDS.TestResults, DataTable))
+            Dim rView As New DataView(resDS.TestResults)
             With rView
                 ' Rows whose Answered or Correct value is null match neither filter, so new blank
                 ' rows count toward neither attempts nor right answers.
@@ -263,7 +263,7 @@ Public Class Tester
 
     Private Sub PopulateTestResults(ByVal TestID As Integer)
         QuestionsBS.Filter = "TestID=" & CStr(TestID)
-        Dim qView As New DataView(CType(resDS.TestResults, DataTable), "TestID=" & CStr(TestID) & " and StudentID=" & CStr(StudentID), "QuestionID", DataViewRowState.CurrentRows)
+        Dim qView As New DataView(resDS.TestResults, "TestID=" & CStr(TestID) & " and StudentID=" & CStr(StudentID), "QuestionID", DataViewRowState.CurrentRows)
         ' This creates one blank result row for each question that has none yet, using consecutive
         ' IDs. For example, if the next ID is 500 and three rows are missing, they get 500, 501
         ' and 502, all saved in one Update.
@@ -294,7 +294,7 @@ Public Class Tester
     Private Function GetResultsRow(ByVal QuestionID As Integer) As ResDataSet.TestResultsRow
         ' This matches by question and student only, not by test, and returns the first row found
         ' or Nothing.
-        Dim tView As New DataView(CType(resDS.TestResults, DataTable), "QuestionID=" & CStr(QuestionID) & " and StudentID=" & CStr(StudentID), "", DataViewRowState.CurrentRows)
+        Dim tView As New DataView(resDS.TestResults, "QuestionID=" & CStr(QuestionID) & " and StudentID=" & CStr(StudentID), "", DataViewRowState.CurrentRows)
         If tView.Count > 0 Then
             Return CType(tView(0).Row, ResDataSet.TestResultsRow)
         End If
@@ -325,7 +325,7 @@ Public Class Tester
     End Sub
 
     Private Function GetExcerpt(ByVal TestID As Integer) As ConDataSet.ExcerptsRow
-        Dim eView As New DataView(CType(conDS.Excerpts, DataTable), "TestID=" & CStr(TestID), "", DataViewRowState.CurrentRows)
+        Dim eView As New DataView(conDS.Excerpts, "TestID=" & CStr(TestID), "", DataViewRowState.CurrentRows)
         If eView.Count > 0 Then
             Return CType(eView(0).Row, ConDataSet.ExcerptsRow)
         End If
@@ -360,10 +360,10 @@ Public Class Tester
             End If
             If bSubmitted Then
                 Dim bIsCorrect As Boolean = (rRow.Correct = 1)
-                Dim bAnswer As String = String.Empty
-                If Not rRow.IsAnswerStringNull Then bAnswer = rRow.AnswerString
+                Dim AnswerText As String = String.Empty
+                If Not rRow.IsAnswerStringNull Then AnswerText = rRow.AnswerString
 
-                AnswerForm1.SendResponses(bIsCorrect, qRow.Question, qRow.Answer1, bAnswer, qRow.AnswerGuide)
+                AnswerForm1.SendResponses(bIsCorrect, qRow.Question, qRow.Answer1, AnswerText, qRow.AnswerGuide)
                 AnswerForm1.Visible = True
                 AnswerForm1.BringToFront()
 
@@ -391,7 +391,7 @@ Public Class Tester
     End Sub
 
     Private Sub QuestionForm1_AnswerSubmitted(ByVal QuestionID As Integer, ByVal IsCorrect As Boolean, ByVal Answer As String, ByVal Correct As String, ByVal StartLocation As Integer) Handles QuestionForm1.AnswerSubmitted
-        Dim tView As New DataView(CType(resDS.TestResults, DataTable), "QuestionID=" & CStr(QuestionID) & " and StudentID=" & CStr(StudentID), "", DataViewRowState.CurrentRows)
+        Dim tView As New DataView(resDS.TestResults, "QuestionID=" & CStr(QuestionID) & " and StudentID=" & CStr(StudentID), "", DataViewRowState.CurrentRows)
         ' If no result row exists, the answer is neither saved nor shown.
         If tView.Count > 0 Then 'This should always be true
             Dim rRow As ResDataSet.TestResultsRow = CType(tView(0).Row, ResDataSet.TestResultsRow)
@@ -428,7 +428,7 @@ Public Class Tester
         End If
         If i <> 0 Then
             ' Only this student's rows are counted, as BuildTestTable counts them for the grid.
-            Dim tView As New DataView(CType(resDS.TestResults, DataTable), "TestID=" & CStr(ActiveTestID) & " and StudentID=" & CStr(StudentID), "", DataViewRowState.CurrentRows)
+            Dim tView As New DataView(resDS.TestResults, "TestID=" & CStr(ActiveTestID) & " and StudentID=" & CStr(StudentID), "", DataViewRowState.CurrentRows)
             Dim TotQ As Integer = tView.Count
             With tView
                 .RowFilter = "TestID=" & CStr(ActiveTestID) & " and StudentID=" & CStr(StudentID) & " and Answered<>0"
