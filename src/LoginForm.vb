@@ -68,7 +68,6 @@ Public Class LoginForm
 
     Private Sub OKClicked()
         Dim dv As DataView
-        Dim res As Boolean = False
 
         ' Both fields are trimmed. Login is matched with LIKE, so its wildcards are bracketed;
         ' Password is matched with equality, so only its quotes are doubled.

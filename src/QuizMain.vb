@@ -133,8 +133,7 @@ Public Class QuizMain
     End Function
     Private Sub LoginRegister()
         'open form to capture new student registration info
-        Dim d As System.Windows.Forms.DialogResult = reg.ShowDialog()
-        If d = System.Windows.Forms.DialogResult.OK Then
+        If reg.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             Dim sr As ResDataSet.StudentsRow = reg.StudentRow
             mStudentID = sr.StudentID
             StatusLabelStudent.Text = "Student: " & sr.Firstname & " " & sr.Lastname

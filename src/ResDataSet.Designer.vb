@@ -2,7 +2,7 @@
 ' ResDataSet: the typed dataset of the results file (students, test results, flashcard
 ' tracking). Written in the shape Visual Studio's TypedDataSetGenerator gives ConDataSet, with
 ' only the members the program calls plus what a typed table needs to work; no row events,
-' no schema serialisation. Tables, columns, keys and types: ../shared/DATASETS.md (issue 4).
+' no schema serialisation.
 '------------------------------------------------------------------------------
 
 Option Strict Off
