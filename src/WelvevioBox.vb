@@ -110,15 +110,17 @@ Public Class WelvevioBox
             End If
             ' Example: for "<b>ab</b>" at 0, ClosePos is 5, so the length is 5 - 0 - 4 + 1 = 2,
             ' which selects "ab".
-            rtBox.Select(OpenPos + StartTag.Length, ClosePos - OpenPos - EndTag.Length + 1)     'select text between tags
+            Dim SpanLength As Integer = ClosePos - OpenPos - EndTag.Length + 1
+            rtBox.Select(OpenPos + StartTag.Length, SpanLength)     'select text between tags
 
 
             Select Case StartTag
                 Case "<i>", "<b>", "<u>"
                     ' A span can hold several fonts, such as italics inside bold, so the style is
-                    ' added a character at a time.
+                    ' added a character at a time. Mono can give back a selection one longer than
+                    ' was asked for, so the loop runs over the span as asked.
                     Dim SpanStart As Integer = rtBox.SelectionStart
-                    For CharPos As Integer = SpanStart To SpanStart + rtBox.SelectionLength - 1
+                    For CharPos As Integer = SpanStart To SpanStart + SpanLength - 1
                         rtBox.Select(CharPos, 1)
                         fstyle = rtBox.SelectionFont.Style Or NewStyle
                         rtBox.SelectionFont = New Font(fname, fsize, fstyle)

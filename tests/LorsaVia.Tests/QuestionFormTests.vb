@@ -55,12 +55,12 @@ Public Class QuestionFormTests
 
     ''' <summary>
     ''' The feedback panel beside the question, squeezed so low that its label rows have no height
-    ''' left, still draws.
+    ''' left, still draws, also for a question whose text holds a start tag with no end tag.
     ''' </summary>
     <Fact>
     Public Sub TheFeedbackPanelDrawsWhenSqueezed()
         Dim feedback As New AnswerForm With {.Size = New Drawing.Size(400, 40)}
-        feedback.SendResponses(False, "Which planet is largest?", "Jupiter", "Mars", "Jupiter is.")
+        feedback.SendResponses(False, "A lake is <a> km long and <b> km wide.", "8", "6", "Area is length times width.")
         Using host As New Form, bmp As New Drawing.Bitmap(400, 40)
             host.Controls.Add(feedback)
             host.Show()
