@@ -553,6 +553,8 @@ Public Class QuestionForm
                     Me.Controls("Button" & k).Visible = False
                     Me.Controls("Answer" & k).Visible = False
                 Next
+                Me.Controls("Answer0").Visible = False
+                Me.Controls("Answer1").Visible = False
 
                 Me.Controls("welvevioExcerptBox").Visible = False
                 Me.Controls("TextBox1").Visible = False
@@ -740,6 +742,8 @@ Public Class QuestionForm
                     Me.Controls("Button" & k).Visible = False
                     Me.Controls("Answer" & k).Visible = False
                 Next
+                Me.Controls("Answer0").Visible = False
+                Me.Controls("Answer1").Visible = False
 
                 Me.Controls("welvevioExcerptBox").Visible = False
                 Me.Controls("TextBox1").Visible = False

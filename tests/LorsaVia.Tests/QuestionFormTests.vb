@@ -33,6 +33,11 @@ Public Class QuestionFormTests
         form.ShowQuestion(New Question(8, "2", QuestionForm.QuestionType.VariableMultipleChoice, "<var> is?", "1+1\2", "2+2\4", "", "", "", "", 0, "", 0, "", "", 0, ""),
                           New Collection, New Result(8, Now, "", 0), Nothing)
         Assert.Equal({True, True, False, False, False}, Enumerable.Range(0, 5).Select(Function(i) form.Controls("Button" & i).Visible))
+
+        ' A true/false question after it shows none of the earlier question's choice boxes.
+        form.ShowQuestion(New Question(9, "3", QuestionForm.QuestionType.SimpleTrueFalse, "Rivers always flow north.", "False", "", "", "", "", "", 0, "", 0, "", "", 0, ""),
+                          New Collection, New Result(9, Now, "", 0), Nothing)
+        Assert.Equal({False, False, False, False, False}, Enumerable.Range(0, 5).Select(Function(i) form.Controls("Answer" & i).Visible))
     End Sub
 
     ''' <summary>
